@@ -3,14 +3,65 @@ Partial Public Class FrmMain
 
     ''' <summary>
     ''' While True, NumericUpDown1_ValueChanged returns at once. The value can then be set from code
-    ''' without saving settings or rearranging rows.
+    ''' without saving settings or rearranging rows. It starts True, so the designer's setting of the
+    ''' value stores nothing; Load turns it off.
     ''' </summary>
-    Private iq As Boolean
+    Private iq As Boolean = True
 
 #Region "Main Method - FrmMain"
 
 #Region "Menu Buttons"
 
+#End Region
+
+#Region "Load and Settings"
+    Private Sub FrmMain_Load(a As Object, e As EventArgs) Handles MyBase.Load
+        iq = True
+        Me.NumericUpDown1.Value = My.Settings.Items
+        iq = False
+        ArrangePathRows()
+        RefreshPaths()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the saved settings in a PropertyGrid, where the paths, the BK values and the count are
+    ''' typed; then saves them and shows them as at Load.
+    ''' </summary>
+    Private Sub BtnSettings_Click(a As Object, e As EventArgs) Handles BtnSettings.Click
+        Using dialog As New Form With {.Text = Me.BtnSettings.Text, .Size = New Size(480, 600), .StartPosition = FormStartPosition.CenterParent}
+            dialog.Controls.Add(New PropertyGrid With {.Dock = DockStyle.Fill, .SelectedObject = frmset})
+            dialog.ShowDialog(Me)
+        End Using
+        frmset.Save()
+        FrmMain_Load(Me, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Each TextBoxPathN shows My.Settings.PathN; its TextChanged handler then shortens it. An empty
+    ''' box is WhiteSmoke, as the clear buttons leave it.
+    ''' </summary>
+    Private Sub RefreshPaths()
+        For n As Integer = 1 To 18
+            Dim box As Control = Me.Controls("TextBoxPath" & n)
+            box.Text = CStr(My.Settings("Path" & n))
+            box.BackColor = If(box.Text = String.Empty, Color.WhiteSmoke, Color.White)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows rows 1 to My.Settings.Items and hides the others (a row's controls share one Top), moves
+    ''' Panel1 under the last shown row and sizes the window to it.
+    ''' </summary>
+    Private Sub ArrangePathRows()
+        Dim firstTop As Integer = Me.TextBoxPath1.Top
+        For Each ctrl As Control In Me.Controls
+            If ctrl IsNot Me.Panel1 AndAlso ctrl.Top >= firstTop Then
+                ctrl.Visible = (ctrl.Top - firstTop) \ My.Settings.TxtHeight < My.Settings.Items
+            End If
+        Next
+        Me.Panel1.Top = firstTop + My.Settings.Items * My.Settings.TxtHeight
+        Me.ClientSize = New Size(Me.ClientSize.Width, Me.Panel1.Top + My.Settings.PanelHeight)
+    End Sub
 #End Region
 
 #Region "Paths Textboxes"
@@ -19,7 +70,7 @@ Partial Public Class FrmMain
     ''' TextBoxOption12 goes back to AppText.DefaultOption on screen only; no setting is written for
     ''' it. Settings are saved at once.
     ''' </summary>
-    Private Sub Button1_Click(ByVal a As Object, ByVal e As EventArgs)
+    Private Sub Button1_Click(ByVal a As Object, ByVal e As EventArgs) Handles Button1.Click
         Me.TextBoxPath12.Text = String.Empty
         Me.TextBoxPath12.BackColor = Color.WhiteSmoke
         My.Settings.Path12 = String.Empty
@@ -31,7 +82,7 @@ Partial Public Class FrmMain
     ''' Clears path 13 and resets its mask. TextBoxMask7 and setting M13 belong to path 13, so mask
     ''' box numbers do not follow path numbers.
     ''' </summary>
-    Private Sub Button2_Click(ByVal a As Object, ByVal e As EventArgs)
+    Private Sub Button2_Click(ByVal a As Object, ByVal e As EventArgs) Handles Button2.Click
         Me.TextBoxPath13.Text = String.Empty
         Me.TextBoxPath13.BackColor = Color.WhiteSmoke
         My.Settings.Path13 = String.Empty
@@ -43,7 +94,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same as Button1_Click for path 14 and TextBoxOption14; only the path setting is written.
     ''' </summary>
-    Private Sub Button3_Click(ByVal a As Object, ByVal e As EventArgs)
+    Private Sub Button3_Click(ByVal a As Object, ByVal e As EventArgs) Handles Button3.Click
         Me.TextBoxPath14.Text = String.Empty
         Me.TextBoxPath14.BackColor = Color.WhiteSmoke
         My.Settings.Path14 = String.Empty
@@ -54,7 +105,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Clears path 15; its mask is TextBoxMask8 with setting M15.
     ''' </summary>
-    Private Sub Button4_Click(ByVal a As Object, ByVal e As EventArgs)
+    Private Sub Button4_Click(ByVal a As Object, ByVal e As EventArgs) Handles Button4.Click
         Me.TextBoxPath15.Text = String.Empty
         Me.TextBoxPath15.BackColor = Color.WhiteSmoke
         My.Settings.Path15 = String.Empty
@@ -66,7 +117,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same as Button1_Click for path 16 and TextBoxOption16; only the path setting is written.
     ''' </summary>
-    Private Sub Button5_Click(ByVal a As Object, ByVal e As EventArgs)
+    Private Sub Button5_Click(ByVal a As Object, ByVal e As EventArgs) Handles Button5.Click
         Me.TextBoxPath16.Text = String.Empty
         Me.TextBoxPath16.BackColor = Color.WhiteSmoke
         My.Settings.Path16 = String.Empty
@@ -77,7 +128,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Clears path 17; its mask is TextBoxMask9 with setting M17.
     ''' </summary>
-    Private Sub Button6_Click(ByVal a As Object, ByVal e As EventArgs)
+    Private Sub Button6_Click(ByVal a As Object, ByVal e As EventArgs) Handles Button6.Click
         Me.TextBoxPath17.Text = String.Empty
         Me.TextBoxPath17.BackColor = Color.WhiteSmoke
         My.Settings.Path17 = String.Empty
@@ -89,7 +140,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same as Button1_Click for path 18 and TextBoxOption18; only the path setting is written.
     ''' </summary>
-    Private Sub Button7_Click(ByVal a As Object, ByVal e As EventArgs)
+    Private Sub Button7_Click(ByVal a As Object, ByVal e As EventArgs) Handles Button7.Click
         Me.TextBoxPath18.Text = String.Empty
         Me.TextBoxPath18.BackColor = Color.WhiteSmoke
         My.Settings.Path18 = String.Empty
@@ -99,10 +150,10 @@ Partial Public Class FrmMain
 #End Region
 
 #Region "Numeric Up & Down"
-    Private Sub NumericUpDown1_ValueChanged(ByVal a As Object, ByVal e As EventArgs)
+    Private Sub NumericUpDown1_ValueChanged(ByVal a As Object, ByVal e As EventArgs) Handles NumericUpDown1.ValueChanged
         If iq Then Exit Sub
-        ' Reads the control's Text rather than Value and stores it as the number of visible rows.
-        My.Settings.Items = CInt(Me.NumericUpDown1.Text)
+        ' Stores the control's Value as the number of visible rows.
+        My.Settings.Items = CInt(Me.NumericUpDown1.Value)
         ' Both heights are stored before ArrangePathRows runs, so they come from the layout in
         ' place when the value changed.
         My.Settings.PanelHeight = Me.Panel1.Height
@@ -115,7 +166,7 @@ Partial Public Class FrmMain
 #End Region
 
 #Region "Ignore Path Labels"
-    Private Sub pctIgore1_Click(a As Object, e As EventArgs)
+    Private Sub pctIgore1_Click(a As Object, e As EventArgs) Handles pctIgore1.Click
         ' Toggles between the form's back colour (off) and Color.Tomato (on). Any colour other
         ' than the form's counts as on and is set back to the form colour by a click.
         If Me.pctIgore1.BackColor = Me.BackColor Then
@@ -130,7 +181,7 @@ Partial Public Class FrmMain
         UpdateIgnoreLabel()
     End Sub
 
-    Private Sub pctIgore2_Click(a As Object, e As EventArgs)
+    Private Sub pctIgore2_Click(a As Object, e As EventArgs) Handles pctIgore2.Click
         If Me.pctIgore2.BackColor = Me.BackColor Then
             Me.pctIgore2.BackColor = Color.Tomato
         Else
@@ -139,7 +190,7 @@ Partial Public Class FrmMain
         UpdateIgnoreLabel()
     End Sub
 
-    Private Sub pctIgore3_Click(a As Object, e As EventArgs)
+    Private Sub pctIgore3_Click(a As Object, e As EventArgs) Handles pctIgore3.Click
         If Me.pctIgore3.BackColor = Me.BackColor Then
             Me.pctIgore3.BackColor = Color.Tomato
         Else
@@ -148,7 +199,7 @@ Partial Public Class FrmMain
         UpdateIgnoreLabel()
     End Sub
 
-    Private Sub pctIgore4_Click(a As Object, e As EventArgs)
+    Private Sub pctIgore4_Click(a As Object, e As EventArgs) Handles pctIgore4.Click
         If Me.pctIgore4.BackColor = Me.BackColor Then
             Me.pctIgore4.BackColor = Color.Tomato
         Else
@@ -157,7 +208,7 @@ Partial Public Class FrmMain
         UpdateIgnoreLabel()
     End Sub
 
-    Private Sub pctIgore5_Click(a As Object, e As EventArgs)
+    Private Sub pctIgore5_Click(a As Object, e As EventArgs) Handles pctIgore5.Click
         If Me.pctIgore5.BackColor = Me.BackColor Then
             Me.pctIgore5.BackColor = Color.Tomato
         Else
@@ -166,7 +217,7 @@ Partial Public Class FrmMain
         UpdateIgnoreLabel()
     End Sub
 
-    Private Sub pctIgore6_Click(a As Object, e As EventArgs)
+    Private Sub pctIgore6_Click(a As Object, e As EventArgs) Handles pctIgore6.Click
         If Me.pctIgore6.BackColor = Me.BackColor Then
             Me.pctIgore6.BackColor = Color.Tomato
         Else
@@ -175,7 +226,7 @@ Partial Public Class FrmMain
         UpdateIgnoreLabel()
     End Sub
 
-    Private Sub pctIgore7_Click(a As Object, e As EventArgs)
+    Private Sub pctIgore7_Click(a As Object, e As EventArgs) Handles pctIgore7.Click
         If Me.pctIgore7.BackColor = Me.BackColor Then
             Me.pctIgore7.BackColor = Color.Tomato
         Else
@@ -184,7 +235,7 @@ Partial Public Class FrmMain
         UpdateIgnoreLabel()
     End Sub
 
-    Private Sub pctIgore8_Click(a As Object, e As EventArgs)
+    Private Sub pctIgore8_Click(a As Object, e As EventArgs) Handles pctIgore8.Click
         If Me.pctIgore8.BackColor = Me.BackColor Then
             Me.pctIgore8.BackColor = Color.Tomato
         Else
@@ -193,7 +244,7 @@ Partial Public Class FrmMain
         UpdateIgnoreLabel()
     End Sub
 
-    Private Sub pctIgore9_Click(a As Object, e As EventArgs)
+    Private Sub pctIgore9_Click(a As Object, e As EventArgs) Handles pctIgore9.Click
         If Me.pctIgore9.BackColor = Me.BackColor Then
             Me.pctIgore9.BackColor = Color.Tomato
         Else
@@ -234,39 +285,39 @@ Partial Public Class FrmMain
     ''' Selects the whole mask on focus, so typing replaces it instead of inserting into it. The
     ''' other mask boxes do the same.
     ''' </summary>
-    Private Sub TextBoxMask1_Focus(a As Object, e As EventArgs)
+    Private Sub TextBoxMask1_Focus(a As Object, e As EventArgs) Handles TextBoxMask1.Enter
         Me.TextBoxMask1.SelectAll()
     End Sub
 
-    Private Sub TextBoxMask2_Focus(a As Object, e As EventArgs)
+    Private Sub TextBoxMask2_Focus(a As Object, e As EventArgs) Handles TextBoxMask2.Enter
         Me.TextBoxMask2.SelectAll()
     End Sub
 
-    Private Sub TextBoxMask3_Focus(a As Object, e As EventArgs)
+    Private Sub TextBoxMask3_Focus(a As Object, e As EventArgs) Handles TextBoxMask3.Enter
         Me.TextBoxMask3.SelectAll()
     End Sub
 
-    Private Sub TextBoxMask4_Focus(a As Object, e As EventArgs)
+    Private Sub TextBoxMask4_Focus(a As Object, e As EventArgs) Handles TextBoxMask4.Enter
         Me.TextBoxMask4.SelectAll()
     End Sub
 
-    Private Sub TextBoxMask5_Focus(a As Object, e As EventArgs)
+    Private Sub TextBoxMask5_Focus(a As Object, e As EventArgs) Handles TextBoxMask5.Enter
         Me.TextBoxMask5.SelectAll()
     End Sub
 
-    Private Sub TextBoxMask6_Focus(a As Object, e As EventArgs)
+    Private Sub TextBoxMask6_Focus(a As Object, e As EventArgs) Handles TextBoxMask6.Enter
         Me.TextBoxMask6.SelectAll()
     End Sub
 
-    Private Sub TextBoxMask7_Focus(a As Object, e As EventArgs)
+    Private Sub TextBoxMask7_Focus(a As Object, e As EventArgs) Handles TextBoxMask7.Enter
         Me.TextBoxMask7.SelectAll()
     End Sub
 
-    Private Sub TextBoxMask8_Focus(a As Object, e As EventArgs)
+    Private Sub TextBoxMask8_Focus(a As Object, e As EventArgs) Handles TextBoxMask8.Enter
         Me.TextBoxMask8.SelectAll()
     End Sub
 
-    Private Sub TextBoxMask9_Focus(a As Object, e As EventArgs)
+    Private Sub TextBoxMask9_Focus(a As Object, e As EventArgs) Handles TextBoxMask9.Enter
         Me.TextBoxMask9.SelectAll()
     End Sub
 #End Region
@@ -282,7 +333,7 @@ Partial Public Class FrmMain
     ''' trailing comma is padded with AppText.Wildcard, so the first and last entries of the list
     ''' are never empty.
     ''' </summary>
-    Private Sub TextBoxMask1_Leave(a As Object, e As EventArgs)
+    Private Sub TextBoxMask1_Leave(a As Object, e As EventArgs) Handles TextBoxMask1.Leave
         ' The empty check runs first, so a default mask also passes through the comma checks.
         If (Me.TextBoxMask1.Text = String.Empty) Then
             Me.TextBoxMask1.Text = AppText.DefaultMask
@@ -300,7 +351,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same normalising as TextBoxMask1.
     ''' </summary>
-    Private Sub TextBoxMask2_Leave(a As Object, e As EventArgs)
+    Private Sub TextBoxMask2_Leave(a As Object, e As EventArgs) Handles TextBoxMask2.Leave
         If (Me.TextBoxMask2.Text = String.Empty) Then
             Me.TextBoxMask2.Text = AppText.DefaultMask
         End If
@@ -315,7 +366,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same normalising as TextBoxMask1.
     ''' </summary>
-    Private Sub TextBoxMask3_Leave(a As Object, e As EventArgs)
+    Private Sub TextBoxMask3_Leave(a As Object, e As EventArgs) Handles TextBoxMask3.Leave
         If (Me.TextBoxMask3.Text = String.Empty) Then
             Me.TextBoxMask3.Text = AppText.DefaultMask
         End If
@@ -330,7 +381,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same normalising as TextBoxMask1.
     ''' </summary>
-    Private Sub TextBoxMask4_Leave(a As Object, e As EventArgs)
+    Private Sub TextBoxMask4_Leave(a As Object, e As EventArgs) Handles TextBoxMask4.Leave
         If (Me.TextBoxMask4.Text = String.Empty) Then
             Me.TextBoxMask4.Text = AppText.DefaultMask
         End If
@@ -345,7 +396,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same normalising as TextBoxMask1.
     ''' </summary>
-    Private Sub TextBoxMask5_Leave(a As Object, e As EventArgs)
+    Private Sub TextBoxMask5_Leave(a As Object, e As EventArgs) Handles TextBoxMask5.Leave
         If (Me.TextBoxMask5.Text = String.Empty) Then
             Me.TextBoxMask5.Text = AppText.DefaultMask
         End If
@@ -360,7 +411,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same normalising as TextBoxMask1.
     ''' </summary>
-    Private Sub TextBoxMask6_Leave(a As Object, e As EventArgs)
+    Private Sub TextBoxMask6_Leave(a As Object, e As EventArgs) Handles TextBoxMask6.Leave
         If (Me.TextBoxMask6.Text = String.Empty) Then
             Me.TextBoxMask6.Text = AppText.DefaultMask
         End If
@@ -375,7 +426,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same normalising as TextBoxMask1.
     ''' </summary>
-    Private Sub TextBoxMask7_Leave(a As Object, e As EventArgs)
+    Private Sub TextBoxMask7_Leave(a As Object, e As EventArgs) Handles TextBoxMask7.Leave
         If (Me.TextBoxMask7.Text = String.Empty) Then
             Me.TextBoxMask7.Text = AppText.DefaultMask
         End If
@@ -390,7 +441,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same normalising as TextBoxMask1.
     ''' </summary>
-    Private Sub TextBoxMask8_Leave(a As Object, e As EventArgs)
+    Private Sub TextBoxMask8_Leave(a As Object, e As EventArgs) Handles TextBoxMask8.Leave
         If (Me.TextBoxMask8.Text = String.Empty) Then
             Me.TextBoxMask8.Text = AppText.DefaultMask
         End If
@@ -405,7 +456,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same normalising as TextBoxMask1.
     ''' </summary>
-    Private Sub TextBoxMask9_Leave(a As Object, e As EventArgs)
+    Private Sub TextBoxMask9_Leave(a As Object, e As EventArgs) Handles TextBoxMask9.Leave
         If (Me.TextBoxMask9.Text = String.Empty) Then
             Me.TextBoxMask9.Text = AppText.DefaultMask
         End If
@@ -419,7 +470,7 @@ Partial Public Class FrmMain
 #End Region
 
 #Region "ToolTipMethod"
-    Private Sub TextBoxPath1_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath1_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath1.TextChanged
         ' The path is shortened only when its rendered width reaches the box width minus one
         ' pixel. A path that already fits stays whole, and no tooltip is set here.
         If (TextRenderer.MeasureText(Me.TextBoxPath1.Text, Me.TextBoxPath1.Font).Width >= Me.TextBoxPath1.Width - 1) Then
@@ -447,7 +498,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path2.
     ''' </summary>
-    Private Sub TextBoxPath2_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath2_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath2.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath2.Text, Me.TextBoxPath2.Font).Width >= Me.TextBoxPath2.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath2.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath2.Text
@@ -463,7 +514,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path3.
     ''' </summary>
-    Private Sub TextBoxPath3_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath3_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath3.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath3.Text, Me.TextBoxPath3.Font).Width >= Me.TextBoxPath3.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath3.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath3.Text
@@ -479,7 +530,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path4.
     ''' </summary>
-    Private Sub TextBoxPath4_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath4_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath4.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath4.Text, Me.TextBoxPath4.Font).Width >= Me.TextBoxPath4.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath4.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath4.Text
@@ -495,7 +546,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path5.
     ''' </summary>
-    Private Sub TextBoxPath5_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath5_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath5.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath5.Text, Me.TextBoxPath5.Font).Width >= Me.TextBoxPath5.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath5.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath5.Text
@@ -511,7 +562,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path6.
     ''' </summary>
-    Private Sub TextBoxPath6_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath6_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath6.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath6.Text, Me.TextBoxPath6.Font).Width >= Me.TextBoxPath6.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath6.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath6.Text
@@ -527,7 +578,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path7.
     ''' </summary>
-    Private Sub TextBoxPath7_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath7_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath7.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath7.Text, Me.TextBoxPath7.Font).Width >= Me.TextBoxPath7.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath7.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath7.Text
@@ -543,7 +594,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path8.
     ''' </summary>
-    Private Sub TextBoxPath8_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath8_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath8.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath8.Text, Me.TextBoxPath8.Font).Width >= Me.TextBoxPath8.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath8.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath8.Text
@@ -559,7 +610,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path9.
     ''' </summary>
-    Private Sub TextBoxPath9_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath9_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath9.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath9.Text, Me.TextBoxPath9.Font).Width >= Me.TextBoxPath9.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath9.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath9.Text
@@ -575,7 +626,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path10.
     ''' </summary>
-    Private Sub TextBoxPath10_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath10_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath10.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath10.Text, Me.TextBoxPath10.Font).Width >= Me.TextBoxPath10.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath10.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath10.Text
@@ -591,7 +642,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path11.
     ''' </summary>
-    Private Sub TextBoxPath11_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath11_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath11.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath11.Text, Me.TextBoxPath11.Font).Width >= Me.TextBoxPath11.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath11.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath11.Text
@@ -607,7 +658,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path12.
     ''' </summary>
-    Private Sub TextBoxPath12_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath12_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath12.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath12.Text, Me.TextBoxPath12.Font).Width >= Me.TextBoxPath12.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath12.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath12.Text
@@ -623,7 +674,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path13.
     ''' </summary>
-    Private Sub TextBoxPath13_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath13_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath13.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath13.Text, Me.TextBoxPath13.Font).Width >= Me.TextBoxPath13.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath13.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath13.Text
@@ -639,7 +690,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path14.
     ''' </summary>
-    Private Sub TextBoxPath14_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath14_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath14.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath14.Text, Me.TextBoxPath14.Font).Width >= Me.TextBoxPath14.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath14.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath14.Text
@@ -655,7 +706,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path15.
     ''' </summary>
-    Private Sub TextBoxPath15_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath15_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath15.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath15.Text, Me.TextBoxPath15.Font).Width >= Me.TextBoxPath15.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath15.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath15.Text
@@ -671,7 +722,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path16.
     ''' </summary>
-    Private Sub TextBoxPath16_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath16_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath16.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath16.Text, Me.TextBoxPath16.Font).Width >= Me.TextBoxPath16.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath16.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath16.Text
@@ -687,7 +738,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path17.
     ''' </summary>
-    Private Sub TextBoxPath17_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath17_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath17.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath17.Text, Me.TextBoxPath17.Font).Width >= Me.TextBoxPath17.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath17.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath17.Text
@@ -703,7 +754,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Same shortening as TextBoxPath1; the tooltip shows My.Settings.Path18.
     ''' </summary>
-    Private Sub TextBoxPath18_pathlength_ToolTip(a As Object, e As EventArgs)
+    Private Sub TextBoxPath18_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath18.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath18.Text, Me.TextBoxPath18.Font).Width >= Me.TextBoxPath18.Width - 1) Then
             Dim a1 As Integer = Me.TextBoxPath18.Text.Length - 3
             Me.TextBoxFake.Text = Me.TextBoxPath18.Text
@@ -720,7 +771,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Reloads the paths, then returns focus to TextBoxStart.
     ''' </summary>
-    Private Sub ButtonRefresh_Click(a As Object, e As EventArgs)
+    Private Sub ButtonRefresh_Click(a As Object, e As EventArgs) Handles ButtonRefresh.Click
         RefreshPaths()
         Me.TextBoxStart.Select()
     End Sub

@@ -6,8 +6,16 @@ Partial Public Class FrmMain
 #Region "++++ Private Variables ++++"
 
     Private boo_InWork As Boolean
+    ''' <summary>
+    ''' Set with boo_InWork when the window is closed during a run. CallTheFinal then closes it.
+    ''' </summary>
+    Private boo_StopCopyFolders As Boolean
+    ''' <summary>
+    ''' The saved settings the workers read: the paths, the BK values and Items.
+    ''' </summary>
+    Private frmset As My.MySettings = My.Settings
     Private booStopWork As Boolean
-    Private lisErrors As List(Of String)
+    Private lisErrors As New List(Of String)
     ''' <summary>
     ''' This counts twice per run. First it totals the work for the bar's maximum, then it is reset
     ''' to 0 and counts up during copying.
@@ -36,7 +44,7 @@ Partial Public Class FrmMain
     '=================================================================================================
     '|                                        Background Worker                                       |
     '=================================================================================================
-    Private Sub BackWorker1_DoWork(sender As Object, e As DoWorkEventArgs)
+    Private Sub BackWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackWorker1.DoWork
         ' Runs on the worker thread. The first pass only counts the work, so the progress bar gets
         ' a real maximum. The second pass copies. Pair N uses Path(2N-1) as source, Path(2N) as
         ' target and BK N.
@@ -65,9 +73,9 @@ Partial Public Class FrmMain
 
             If boo_InWork = True Then Exit Sub
 
-            ' A pair runs only when its TexN box has a colour other than the form's. Pairs are
+            ' A pair runs only when its pctIgoreN label has a colour other than the form's. Pairs are
             ' tested one by one, so gaps are allowed and pair 3 can run without pair 2.
-            If Not Tex1.BackColor = Me.BackColor Then
+            If Not pctIgore1.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path1) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path2) Then
                     booStopWork = True
                     strFromPath = frmset.Path1
@@ -87,7 +95,7 @@ Partial Public Class FrmMain
             If boo_InWork = True Then Exit Sub
 
 
-            If Not Tex2.BackColor = Me.BackColor Then
+            If Not pctIgore2.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path3) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path4) Then
                     booStopWork = True
                     strFromPath = frmset.Path3
@@ -99,7 +107,7 @@ Partial Public Class FrmMain
             End If
             If boo_InWork = True Then Exit Sub
 
-            If Not Tex3.BackColor = Me.BackColor Then
+            If Not pctIgore3.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path5) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path6) Then
                     booStopWork = True
                     strFromPath = frmset.Path5
@@ -111,7 +119,7 @@ Partial Public Class FrmMain
             End If
             If boo_InWork = True Then Exit Sub
 
-            If Not Tex4.BackColor = Me.BackColor Then
+            If Not pctIgore4.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path7) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path8) Then
                     booStopWork = True
                     strFromPath = frmset.Path7
@@ -123,7 +131,7 @@ Partial Public Class FrmMain
             End If
             If boo_InWork = True Then Exit Sub
 
-            If Not Tex5.BackColor = Me.BackColor Then
+            If Not pctIgore5.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path9) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path10) Then
                     booStopWork = True
                     strFromPath = frmset.Path9
@@ -135,7 +143,7 @@ Partial Public Class FrmMain
             End If
             If boo_InWork = True Then Exit Sub
 
-            If Not Tex6.BackColor = Me.BackColor Then
+            If Not pctIgore6.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path11) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path12) Then
                     booStopWork = True
                     strFromPath = frmset.Path11
@@ -147,7 +155,7 @@ Partial Public Class FrmMain
             End If
             If boo_InWork = True Then Exit Sub
 
-            If Not Tex7.BackColor = Me.BackColor Then
+            If Not pctIgore7.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path13) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path14) Then
                     booStopWork = True
                     strFromPath = frmset.Path13
@@ -159,7 +167,7 @@ Partial Public Class FrmMain
             End If
             If boo_InWork = True Then Exit Sub
 
-            If Not Tex8.BackColor = Me.BackColor Then
+            If Not pctIgore8.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path15) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path16) Then
                     booStopWork = True
                     strFromPath = frmset.Path15
@@ -171,7 +179,7 @@ Partial Public Class FrmMain
             End If
             If boo_InWork = True Then Exit Sub
 
-            If Not Tex9.BackColor = Me.BackColor Then
+            If Not pctIgore9.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path17) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path18) Then
                     booStopWork = True
                     strFromPath = frmset.Path17
@@ -203,7 +211,7 @@ Partial Public Class FrmMain
             ' was not counted for. A folder that vanished between the passes makes that pair skip
             ' silently.
             If boo_InWork = False Then
-                If Not Tex1.BackColor = Me.BackColor Then
+                If Not pctIgore1.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path1) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path2) Then
                         booStopWork = True
                         strFromPath = frmset.Path1
@@ -219,7 +227,7 @@ Partial Public Class FrmMain
                 End If
                 If boo_InWork = True Then Exit Sub
 
-                If Not Tex2.BackColor = Me.BackColor Then
+                If Not pctIgore2.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path3) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path4) Then
                         booStopWork = True
                         strFromPath = frmset.Path3
@@ -232,7 +240,7 @@ Partial Public Class FrmMain
                 End If
                 If boo_InWork = True Then Exit Sub
 
-                If Not Tex3.BackColor = Me.BackColor Then
+                If Not pctIgore3.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path5) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path6) Then
                         booStopWork = True
                         strFromPath = frmset.Path5
@@ -245,7 +253,7 @@ Partial Public Class FrmMain
                 End If
                 If boo_InWork = True Then Exit Sub
 
-                If Not Tex4.BackColor = Me.BackColor Then
+                If Not pctIgore4.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path7) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path8) Then
                         booStopWork = True
                         strFromPath = frmset.Path7
@@ -258,7 +266,7 @@ Partial Public Class FrmMain
                 End If
                 If boo_InWork = True Then Exit Sub
 
-                If Not Tex5.BackColor = Me.BackColor Then
+                If Not pctIgore5.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path9) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path10) Then
                         booStopWork = True
                         strFromPath = frmset.Path9
@@ -271,7 +279,7 @@ Partial Public Class FrmMain
                 End If
                 If boo_InWork = True Then Exit Sub
 
-                If Not Tex6.BackColor = Me.BackColor Then
+                If Not pctIgore6.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path11) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path12) Then
                         booStopWork = True
                         strFromPath = frmset.Path11
@@ -284,7 +292,7 @@ Partial Public Class FrmMain
                 End If
                 If boo_InWork = True Then Exit Sub
 
-                If Not Tex7.BackColor = Me.BackColor Then
+                If Not pctIgore7.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path13) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path14) Then
                         booStopWork = True
                         strFromPath = frmset.Path13
@@ -297,7 +305,7 @@ Partial Public Class FrmMain
                 End If
                 If boo_InWork = True Then Exit Sub
 
-                If Not Tex8.BackColor = Me.BackColor Then
+                If Not pctIgore8.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path15) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path16) Then
                         booStopWork = True
                         strFromPath = frmset.Path15
@@ -310,7 +318,7 @@ Partial Public Class FrmMain
                 End If
                 If boo_InWork = True Then Exit Sub
 
-                If Not Tex9.BackColor = Me.BackColor Then
+                If Not pctIgore9.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path17) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path18) Then
                         booStopWork = True
                         strFromPath = frmset.Path17
@@ -337,7 +345,7 @@ Partial Public Class FrmMain
     ''' The BackgroundWorker raises this event after DoWork has returned, so lisErrors and the
     ''' counters are no longer being changed.
     ''' </summary>
-    Private Sub BackWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs)
+    Private Sub BackWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackWorker1.RunWorkerCompleted
         CallTheFinal()
     End Sub
 
@@ -350,7 +358,7 @@ Partial Public Class FrmMain
         '' CHANGE LABEL TEXT
         LblBottom.Text = Language.LB7_sTextJobIsDone
         LblBottom.BackColor = Color.FromArgb(201, 211, 205)
-        Timer1.Start()
+        tmrCompBoxDisplay.Start()
         ''
         BtnStart.Enabled = True : BtnStart.BackColor = Color.Gainsboro
         BtnSettings.Enabled = True
@@ -390,14 +398,132 @@ Partial Public Class FrmMain
 
 #End Region
 
+#Region "++++ Start, Stop and Close ++++"
+
+    ''' <summary>
+    ''' When idle, starts a run: BackWorker1 copies the marked pairs, BackWorker2 the first Items
+    ''' pairs. During a run, a click stops it after the current pair.
+    ''' </summary>
+    Private Sub BtnStart_Click(a As Object, e As EventArgs) Handles BtnStart.Click
+        If BackWorker1.IsBusy OrElse BackWorker2.IsBusy Then
+            boo_InWork = True
+            BtnStart.Enabled = False
+            Exit Sub
+        End If
+        boo_InWork = False
+        BtnSettings.Enabled = False
+        BtnStart.BackColor = Color.Tomato
+        SetMarqueeStyle(True)
+        If Label1.Text = AppText.IgnoreOnText Then
+            BackWorker1.RunWorkerAsync()
+        Else
+            BackWorker2.RunWorkerAsync()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' During a run the window stays open until the current pair is done; CallTheFinal closes it.
+    ''' </summary>
+    Private Sub FrmMain_FormClosing(a As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If BackWorker1.IsBusy OrElse BackWorker2.IsBusy Then
+            boo_StopCopyFolders = True
+            boo_InWork = True
+            BtnStart.Enabled = False
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Sub tmrCompBoxDisplay_Elapsed(a As Object, e As System.Timers.ElapsedEventArgs) Handles tmrCompBoxDisplay.Elapsed
+        LblBottom.BackColor = Me.BackColor
+    End Sub
+
+#End Region
+
+#Region "++++ Copy Work ++++"
+
+    ''' <summary>
+    ''' The counting pass of the current pair: adds its folders (strFromPath and every subfolder)
+    ''' and their files to intProgress, and returns the folders.
+    ''' </summary>
+    Private Function GetProgressAll() As List(Of String)
+        Dim folders As New List(Of String) From {strFromPath}
+        folders.AddRange(IO.Directory.GetDirectories(strFromPath, AppText.Wildcard, IO.SearchOption.AllDirectories))
+        For Each folder As String In folders
+            intProgress += 1 + IO.Directory.GetFiles(folder).Length
+        Next
+        Return folders
+    End Function
+
+    ''' <summary>
+    ''' The copy pass of the current pair: each folder gets its twin under strToPath, and each file
+    ''' that the target lacks or that differs in size or time is copied. In mirror mode a target
+    ''' file that the source folder lacks is deleted, unless the pair's intBK keeps it as a backup.
+    ''' </summary>
+    Private Sub WorkFunction(folders As List(Of String))
+        For Each folder As String In folders
+            Dim target As String = IO.Path.Combine(strToPath, folder.Substring(strFromPath.Length).TrimStart(IO.Path.DirectorySeparatorChar, IO.Path.AltDirectorySeparatorChar))
+            intProgress += 1
+            Try
+                If Not IO.Directory.Exists(target) Then
+                    IO.Directory.CreateDirectory(target)
+                    intFoldersCreated += 1
+                    intProgressCountFoldersCreated += 1
+                End If
+                If strMode = res.sModeMirror AndAlso intBK = 0 Then
+                    For Each extra As String In IO.Directory.GetFiles(target)
+                        If Not IO.File.Exists(IO.Path.Combine(folder, IO.Path.GetFileName(extra))) Then IO.File.Delete(extra)
+                    Next
+                End If
+            Catch ex As Exception
+                intProgressCountFoldersFailed += 1
+                lisErrors.Add(strPairName & ": " & target & ": " & ex.Message)
+            End Try
+            ChangeProgress(intProgress)
+            For Each file As String In IO.Directory.GetFiles(folder)
+                Dim source As New IO.FileInfo(file)
+                Dim copy As New IO.FileInfo(IO.Path.Combine(target, source.Name))
+                intProgress += 1
+                Try
+                    If Not copy.Exists OrElse copy.Length <> source.Length OrElse copy.LastWriteTimeUtc <> source.LastWriteTimeUtc Then
+                        source.CopyTo(copy.FullName, True)
+                        intFilesCopied += 1
+                        intProgressCountFilesCopied += 1
+                    End If
+                Catch ex As Exception
+                    intFilesFailed += 1
+                    lisErrors.Add(strPairName & ": " & copy.FullName & ": " & ex.Message)
+                End Try
+                ChangeProgress(intProgress)
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The progress bar's setters. The workers call them from their own thread, so each goes
+    ''' through Me.Invoke.
+    ''' </summary>
+    Private Sub ChangeProgress(value As Integer)
+        Me.Invoke(New MethodInvoker(Sub() pgbarFileCopy.Value = Math.Min(value, pgbarFileCopy.Maximum)))
+    End Sub
+
+    Private Sub SetProgressMaximum(max As Integer)
+        Me.Invoke(New MethodInvoker(Sub() pgbarFileCopy.Maximum = max))
+    End Sub
+
+    Private Sub SetMarqueeStyle(isOn As Boolean)
+        Me.Invoke(New MethodInvoker(Sub() pgbarFileCopy.Style = If(isOn, ProgressBarStyle.Marquee, ProgressBarStyle.Continuous)))
+    End Sub
+
+#End Region
+
 #Region "++++ Background Worker 2 ++++"
 
     '=================================================================================================
     '|                                       Background Worker 2                                      |
     '=================================================================================================
-    Private Sub BackWorker2_DoWork(sender As Object, e As DoWorkEventArgs)
+    Private Sub BackWorker2_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackWorker2.DoWork
         ' This does the same two passes as BackWorker1_DoWork. Here the pairs come from
-        ' frmset.Items instead of the TexN colours, so only the first Items pairs are used, with
+        ' frmset.Items instead of the pctIgoreN colours, so only the first Items pairs are used, with
         ' no gaps.
         Try
 
@@ -682,7 +808,7 @@ Partial Public Class FrmMain
     ''' Both workers finish through CallTheFinal, so the error display and the summary behave the
     ''' same whichever worker ran.
     ''' </summary>
-    Private Sub BackWorker2_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs)
+    Private Sub BackWorker2_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackWorker2.RunWorkerCompleted
         CallTheFinal()
     End Sub
 

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmMain
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: THE FOLLOWING PROCEDURE IS REQUIRED BY THE WINDOWS FORM DESIGNER
     'IT CAN BE MODIFIED USING THE WINDOWS FORM DESIGNER.  
@@ -121,7 +137,79 @@ Partial Class FrmMain
         Me.cbOverWrite2 = New System.Windows.Forms.ComboBox
         Me.cbDelNot2 = New System.Windows.Forms.ComboBox
         Me.lblHeader = New System.Windows.Forms.Label
+        Me.lblName1 = New System.Windows.Forms.Label
+        Me.pctIgore1 = New System.Windows.Forms.Label
+        Me.TextBoxPath1 = New System.Windows.Forms.TextBox
+        Me.TextBoxPath2 = New System.Windows.Forms.TextBox
+        Me.TextBoxMask1 = New System.Windows.Forms.TextBox
+        Me.lblName2 = New System.Windows.Forms.Label
+        Me.pctIgore2 = New System.Windows.Forms.Label
+        Me.TextBoxPath3 = New System.Windows.Forms.TextBox
+        Me.TextBoxPath4 = New System.Windows.Forms.TextBox
+        Me.TextBoxMask2 = New System.Windows.Forms.TextBox
+        Me.lblName3 = New System.Windows.Forms.Label
+        Me.pctIgore3 = New System.Windows.Forms.Label
+        Me.TextBoxPath5 = New System.Windows.Forms.TextBox
+        Me.TextBoxPath6 = New System.Windows.Forms.TextBox
+        Me.TextBoxMask3 = New System.Windows.Forms.TextBox
+        Me.lblName4 = New System.Windows.Forms.Label
+        Me.pctIgore4 = New System.Windows.Forms.Label
+        Me.TextBoxPath7 = New System.Windows.Forms.TextBox
+        Me.TextBoxPath8 = New System.Windows.Forms.TextBox
+        Me.TextBoxMask4 = New System.Windows.Forms.TextBox
+        Me.lblName5 = New System.Windows.Forms.Label
+        Me.pctIgore5 = New System.Windows.Forms.Label
+        Me.TextBoxPath9 = New System.Windows.Forms.TextBox
+        Me.TextBoxPath10 = New System.Windows.Forms.TextBox
+        Me.TextBoxMask5 = New System.Windows.Forms.TextBox
+        Me.lblName6 = New System.Windows.Forms.Label
+        Me.pctIgore6 = New System.Windows.Forms.Label
+        Me.TextBoxPath11 = New System.Windows.Forms.TextBox
+        Me.TextBoxPath12 = New System.Windows.Forms.TextBox
+        Me.Button1 = New System.Windows.Forms.Button
+        Me.TextBoxMask6 = New System.Windows.Forms.TextBox
+        Me.TextBoxOption12 = New System.Windows.Forms.TextBox
+        Me.lblName7 = New System.Windows.Forms.Label
+        Me.pctIgore7 = New System.Windows.Forms.Label
+        Me.TextBoxPath13 = New System.Windows.Forms.TextBox
+        Me.Button2 = New System.Windows.Forms.Button
+        Me.TextBoxPath14 = New System.Windows.Forms.TextBox
+        Me.Button3 = New System.Windows.Forms.Button
+        Me.TextBoxMask7 = New System.Windows.Forms.TextBox
+        Me.TextBoxOption14 = New System.Windows.Forms.TextBox
+        Me.lblName8 = New System.Windows.Forms.Label
+        Me.pctIgore8 = New System.Windows.Forms.Label
+        Me.TextBoxPath15 = New System.Windows.Forms.TextBox
+        Me.Button4 = New System.Windows.Forms.Button
+        Me.TextBoxPath16 = New System.Windows.Forms.TextBox
+        Me.Button5 = New System.Windows.Forms.Button
+        Me.TextBoxMask8 = New System.Windows.Forms.TextBox
+        Me.TextBoxOption16 = New System.Windows.Forms.TextBox
+        Me.lblName9 = New System.Windows.Forms.Label
+        Me.pctIgore9 = New System.Windows.Forms.Label
+        Me.TextBoxPath17 = New System.Windows.Forms.TextBox
+        Me.Button6 = New System.Windows.Forms.Button
+        Me.TextBoxPath18 = New System.Windows.Forms.TextBox
+        Me.Button7 = New System.Windows.Forms.Button
+        Me.TextBoxMask9 = New System.Windows.Forms.TextBox
+        Me.TextBoxOption18 = New System.Windows.Forms.TextBox
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.BtnStart = New System.Windows.Forms.Button
+        Me.BtnSettings = New System.Windows.Forms.Button
+        Me.ButtonRefresh = New System.Windows.Forms.Button
+        Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.LblBottom = New System.Windows.Forms.Label
+        Me.LblRight = New System.Windows.Forms.Label
+        Me.TxtErrors = New System.Windows.Forms.TextBox
+        Me.TextBoxRow = New System.Windows.Forms.TextBox
+        Me.TextBoxFake = New System.Windows.Forms.TextBox
+        Me.TextBoxStart = New System.Windows.Forms.TextBox
+        Me.ToolTipApp = New System.Windows.Forms.ToolTip(Me.components)
+        Me.BackWorker1 = New System.ComponentModel.BackgroundWorker
+        Me.BackWorker2 = New System.ComponentModel.BackgroundWorker
         Me.pnlAlternate.SuspendLayout()
+        Me.Panel1.SuspendLayout()
         Me.mnuTop.SuspendLayout()
         CType(Me.picDateInfo, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pic24hr, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -161,6 +249,7 @@ Partial Class FrmMain
         CType(Me.picNotFound, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tmrProgress, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tmrCompBoxDisplay, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'cmdCopy
@@ -314,6 +403,8 @@ Partial Class FrmMain
         'pgbarFileCopy
         '
         resources.ApplyResources(Me.pgbarFileCopy, "pgbarFileCopy")
+        Me.pgbarFileCopy.Location = New System.Drawing.Point(8, 44)
+        Me.pgbarFileCopy.Size = New System.Drawing.Size(754, 18)
         Me.pgbarFileCopy.Name = "pgbarFileCopy"
         '
         'lblStatus
@@ -881,11 +972,600 @@ Partial Class FrmMain
         resources.ApplyResources(Me.lblHeader, "lblHeader")
         Me.lblHeader.Name = "lblHeader"
         '
+        'lblName1
+        '
+        Me.lblName1.Location = New System.Drawing.Point(8, 120)
+        Me.lblName1.Name = "lblName1"
+        Me.lblName1.Size = New System.Drawing.Size(52, 20)
+        Me.lblName1.Text = "Pair 1"
+        Me.lblName1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pctIgore1
+        '
+        Me.pctIgore1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pctIgore1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pctIgore1.Location = New System.Drawing.Point(62, 120)
+        Me.pctIgore1.Name = "pctIgore1"
+        Me.pctIgore1.Size = New System.Drawing.Size(14, 20)
+        '
+        'TextBoxPath1
+        '
+        Me.TextBoxPath1.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath1.Location = New System.Drawing.Point(80, 120)
+        Me.TextBoxPath1.Name = "TextBoxPath1"
+        Me.TextBoxPath1.ReadOnly = True
+        Me.TextBoxPath1.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxPath2
+        '
+        Me.TextBoxPath2.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath2.Location = New System.Drawing.Point(360, 120)
+        Me.TextBoxPath2.Name = "TextBoxPath2"
+        Me.TextBoxPath2.ReadOnly = True
+        Me.TextBoxPath2.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxMask1
+        '
+        Me.TextBoxMask1.Location = New System.Drawing.Point(640, 120)
+        Me.TextBoxMask1.Name = "TextBoxMask1"
+        Me.TextBoxMask1.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxMask1.Text = AppText.DefaultMask
+        '
+        'lblName2
+        '
+        Me.lblName2.Location = New System.Drawing.Point(8, 146)
+        Me.lblName2.Name = "lblName2"
+        Me.lblName2.Size = New System.Drawing.Size(52, 20)
+        Me.lblName2.Text = "Pair 2"
+        Me.lblName2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pctIgore2
+        '
+        Me.pctIgore2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pctIgore2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pctIgore2.Location = New System.Drawing.Point(62, 146)
+        Me.pctIgore2.Name = "pctIgore2"
+        Me.pctIgore2.Size = New System.Drawing.Size(14, 20)
+        '
+        'TextBoxPath3
+        '
+        Me.TextBoxPath3.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath3.Location = New System.Drawing.Point(80, 146)
+        Me.TextBoxPath3.Name = "TextBoxPath3"
+        Me.TextBoxPath3.ReadOnly = True
+        Me.TextBoxPath3.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxPath4
+        '
+        Me.TextBoxPath4.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath4.Location = New System.Drawing.Point(360, 146)
+        Me.TextBoxPath4.Name = "TextBoxPath4"
+        Me.TextBoxPath4.ReadOnly = True
+        Me.TextBoxPath4.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxMask2
+        '
+        Me.TextBoxMask2.Location = New System.Drawing.Point(640, 146)
+        Me.TextBoxMask2.Name = "TextBoxMask2"
+        Me.TextBoxMask2.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxMask2.Text = AppText.DefaultMask
+        '
+        'lblName3
+        '
+        Me.lblName3.Location = New System.Drawing.Point(8, 172)
+        Me.lblName3.Name = "lblName3"
+        Me.lblName3.Size = New System.Drawing.Size(52, 20)
+        Me.lblName3.Text = "Pair 3"
+        Me.lblName3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pctIgore3
+        '
+        Me.pctIgore3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pctIgore3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pctIgore3.Location = New System.Drawing.Point(62, 172)
+        Me.pctIgore3.Name = "pctIgore3"
+        Me.pctIgore3.Size = New System.Drawing.Size(14, 20)
+        '
+        'TextBoxPath5
+        '
+        Me.TextBoxPath5.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath5.Location = New System.Drawing.Point(80, 172)
+        Me.TextBoxPath5.Name = "TextBoxPath5"
+        Me.TextBoxPath5.ReadOnly = True
+        Me.TextBoxPath5.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxPath6
+        '
+        Me.TextBoxPath6.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath6.Location = New System.Drawing.Point(360, 172)
+        Me.TextBoxPath6.Name = "TextBoxPath6"
+        Me.TextBoxPath6.ReadOnly = True
+        Me.TextBoxPath6.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxMask3
+        '
+        Me.TextBoxMask3.Location = New System.Drawing.Point(640, 172)
+        Me.TextBoxMask3.Name = "TextBoxMask3"
+        Me.TextBoxMask3.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxMask3.Text = AppText.DefaultMask
+        '
+        'lblName4
+        '
+        Me.lblName4.Location = New System.Drawing.Point(8, 198)
+        Me.lblName4.Name = "lblName4"
+        Me.lblName4.Size = New System.Drawing.Size(52, 20)
+        Me.lblName4.Text = "Pair 4"
+        Me.lblName4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pctIgore4
+        '
+        Me.pctIgore4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pctIgore4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pctIgore4.Location = New System.Drawing.Point(62, 198)
+        Me.pctIgore4.Name = "pctIgore4"
+        Me.pctIgore4.Size = New System.Drawing.Size(14, 20)
+        '
+        'TextBoxPath7
+        '
+        Me.TextBoxPath7.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath7.Location = New System.Drawing.Point(80, 198)
+        Me.TextBoxPath7.Name = "TextBoxPath7"
+        Me.TextBoxPath7.ReadOnly = True
+        Me.TextBoxPath7.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxPath8
+        '
+        Me.TextBoxPath8.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath8.Location = New System.Drawing.Point(360, 198)
+        Me.TextBoxPath8.Name = "TextBoxPath8"
+        Me.TextBoxPath8.ReadOnly = True
+        Me.TextBoxPath8.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxMask4
+        '
+        Me.TextBoxMask4.Location = New System.Drawing.Point(640, 198)
+        Me.TextBoxMask4.Name = "TextBoxMask4"
+        Me.TextBoxMask4.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxMask4.Text = AppText.DefaultMask
+        '
+        'lblName5
+        '
+        Me.lblName5.Location = New System.Drawing.Point(8, 224)
+        Me.lblName5.Name = "lblName5"
+        Me.lblName5.Size = New System.Drawing.Size(52, 20)
+        Me.lblName5.Text = "Pair 5"
+        Me.lblName5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pctIgore5
+        '
+        Me.pctIgore5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pctIgore5.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pctIgore5.Location = New System.Drawing.Point(62, 224)
+        Me.pctIgore5.Name = "pctIgore5"
+        Me.pctIgore5.Size = New System.Drawing.Size(14, 20)
+        '
+        'TextBoxPath9
+        '
+        Me.TextBoxPath9.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath9.Location = New System.Drawing.Point(80, 224)
+        Me.TextBoxPath9.Name = "TextBoxPath9"
+        Me.TextBoxPath9.ReadOnly = True
+        Me.TextBoxPath9.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxPath10
+        '
+        Me.TextBoxPath10.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath10.Location = New System.Drawing.Point(360, 224)
+        Me.TextBoxPath10.Name = "TextBoxPath10"
+        Me.TextBoxPath10.ReadOnly = True
+        Me.TextBoxPath10.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxMask5
+        '
+        Me.TextBoxMask5.Location = New System.Drawing.Point(640, 224)
+        Me.TextBoxMask5.Name = "TextBoxMask5"
+        Me.TextBoxMask5.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxMask5.Text = AppText.DefaultMask
+        '
+        'lblName6
+        '
+        Me.lblName6.Location = New System.Drawing.Point(8, 250)
+        Me.lblName6.Name = "lblName6"
+        Me.lblName6.Size = New System.Drawing.Size(52, 20)
+        Me.lblName6.Text = "Pair 6"
+        Me.lblName6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pctIgore6
+        '
+        Me.pctIgore6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pctIgore6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pctIgore6.Location = New System.Drawing.Point(62, 250)
+        Me.pctIgore6.Name = "pctIgore6"
+        Me.pctIgore6.Size = New System.Drawing.Size(14, 20)
+        '
+        'TextBoxPath11
+        '
+        Me.TextBoxPath11.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath11.Location = New System.Drawing.Point(80, 250)
+        Me.TextBoxPath11.Name = "TextBoxPath11"
+        Me.TextBoxPath11.ReadOnly = True
+        Me.TextBoxPath11.Size = New System.Drawing.Size(250, 20)
+        '
+        'TextBoxPath12
+        '
+        Me.TextBoxPath12.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath12.Location = New System.Drawing.Point(360, 250)
+        Me.TextBoxPath12.Name = "TextBoxPath12"
+        Me.TextBoxPath12.ReadOnly = True
+        Me.TextBoxPath12.Size = New System.Drawing.Size(250, 20)
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(612, 250)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(24, 20)
+        Me.Button1.Text = "X"
+        '
+        'TextBoxMask6
+        '
+        Me.TextBoxMask6.Location = New System.Drawing.Point(640, 250)
+        Me.TextBoxMask6.Name = "TextBoxMask6"
+        Me.TextBoxMask6.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxMask6.Text = AppText.DefaultMask
+        '
+        'TextBoxOption12
+        '
+        Me.TextBoxOption12.Location = New System.Drawing.Point(704, 250)
+        Me.TextBoxOption12.Name = "TextBoxOption12"
+        Me.TextBoxOption12.ReadOnly = True
+        Me.TextBoxOption12.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxOption12.Text = AppText.DefaultOption
+        '
+        'lblName7
+        '
+        Me.lblName7.Location = New System.Drawing.Point(8, 276)
+        Me.lblName7.Name = "lblName7"
+        Me.lblName7.Size = New System.Drawing.Size(52, 20)
+        Me.lblName7.Text = "Pair 7"
+        Me.lblName7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pctIgore7
+        '
+        Me.pctIgore7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pctIgore7.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pctIgore7.Location = New System.Drawing.Point(62, 276)
+        Me.pctIgore7.Name = "pctIgore7"
+        Me.pctIgore7.Size = New System.Drawing.Size(14, 20)
+        '
+        'TextBoxPath13
+        '
+        Me.TextBoxPath13.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath13.Location = New System.Drawing.Point(80, 276)
+        Me.TextBoxPath13.Name = "TextBoxPath13"
+        Me.TextBoxPath13.ReadOnly = True
+        Me.TextBoxPath13.Size = New System.Drawing.Size(250, 20)
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(332, 276)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(24, 20)
+        Me.Button2.Text = "X"
+        '
+        'TextBoxPath14
+        '
+        Me.TextBoxPath14.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath14.Location = New System.Drawing.Point(360, 276)
+        Me.TextBoxPath14.Name = "TextBoxPath14"
+        Me.TextBoxPath14.ReadOnly = True
+        Me.TextBoxPath14.Size = New System.Drawing.Size(250, 20)
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(612, 276)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(24, 20)
+        Me.Button3.Text = "X"
+        '
+        'TextBoxMask7
+        '
+        Me.TextBoxMask7.Location = New System.Drawing.Point(640, 276)
+        Me.TextBoxMask7.Name = "TextBoxMask7"
+        Me.TextBoxMask7.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxMask7.Text = AppText.DefaultMask
+        '
+        'TextBoxOption14
+        '
+        Me.TextBoxOption14.Location = New System.Drawing.Point(704, 276)
+        Me.TextBoxOption14.Name = "TextBoxOption14"
+        Me.TextBoxOption14.ReadOnly = True
+        Me.TextBoxOption14.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxOption14.Text = AppText.DefaultOption
+        '
+        'lblName8
+        '
+        Me.lblName8.Location = New System.Drawing.Point(8, 302)
+        Me.lblName8.Name = "lblName8"
+        Me.lblName8.Size = New System.Drawing.Size(52, 20)
+        Me.lblName8.Text = "Pair 8"
+        Me.lblName8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pctIgore8
+        '
+        Me.pctIgore8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pctIgore8.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pctIgore8.Location = New System.Drawing.Point(62, 302)
+        Me.pctIgore8.Name = "pctIgore8"
+        Me.pctIgore8.Size = New System.Drawing.Size(14, 20)
+        '
+        'TextBoxPath15
+        '
+        Me.TextBoxPath15.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath15.Location = New System.Drawing.Point(80, 302)
+        Me.TextBoxPath15.Name = "TextBoxPath15"
+        Me.TextBoxPath15.ReadOnly = True
+        Me.TextBoxPath15.Size = New System.Drawing.Size(250, 20)
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(332, 302)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(24, 20)
+        Me.Button4.Text = "X"
+        '
+        'TextBoxPath16
+        '
+        Me.TextBoxPath16.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath16.Location = New System.Drawing.Point(360, 302)
+        Me.TextBoxPath16.Name = "TextBoxPath16"
+        Me.TextBoxPath16.ReadOnly = True
+        Me.TextBoxPath16.Size = New System.Drawing.Size(250, 20)
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(612, 302)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(24, 20)
+        Me.Button5.Text = "X"
+        '
+        'TextBoxMask8
+        '
+        Me.TextBoxMask8.Location = New System.Drawing.Point(640, 302)
+        Me.TextBoxMask8.Name = "TextBoxMask8"
+        Me.TextBoxMask8.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxMask8.Text = AppText.DefaultMask
+        '
+        'TextBoxOption16
+        '
+        Me.TextBoxOption16.Location = New System.Drawing.Point(704, 302)
+        Me.TextBoxOption16.Name = "TextBoxOption16"
+        Me.TextBoxOption16.ReadOnly = True
+        Me.TextBoxOption16.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxOption16.Text = AppText.DefaultOption
+        '
+        'lblName9
+        '
+        Me.lblName9.Location = New System.Drawing.Point(8, 328)
+        Me.lblName9.Name = "lblName9"
+        Me.lblName9.Size = New System.Drawing.Size(52, 20)
+        Me.lblName9.Text = "Pair 9"
+        Me.lblName9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'pctIgore9
+        '
+        Me.pctIgore9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pctIgore9.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.pctIgore9.Location = New System.Drawing.Point(62, 328)
+        Me.pctIgore9.Name = "pctIgore9"
+        Me.pctIgore9.Size = New System.Drawing.Size(14, 20)
+        '
+        'TextBoxPath17
+        '
+        Me.TextBoxPath17.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath17.Location = New System.Drawing.Point(80, 328)
+        Me.TextBoxPath17.Name = "TextBoxPath17"
+        Me.TextBoxPath17.ReadOnly = True
+        Me.TextBoxPath17.Size = New System.Drawing.Size(250, 20)
+        '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(332, 328)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(24, 20)
+        Me.Button6.Text = "X"
+        '
+        'TextBoxPath18
+        '
+        Me.TextBoxPath18.BackColor = System.Drawing.Color.White
+        Me.TextBoxPath18.Location = New System.Drawing.Point(360, 328)
+        Me.TextBoxPath18.Name = "TextBoxPath18"
+        Me.TextBoxPath18.ReadOnly = True
+        Me.TextBoxPath18.Size = New System.Drawing.Size(250, 20)
+        '
+        'Button7
+        '
+        Me.Button7.Location = New System.Drawing.Point(612, 328)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(24, 20)
+        Me.Button7.Text = "X"
+        '
+        'TextBoxMask9
+        '
+        Me.TextBoxMask9.Location = New System.Drawing.Point(640, 328)
+        Me.TextBoxMask9.Name = "TextBoxMask9"
+        Me.TextBoxMask9.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxMask9.Text = AppText.DefaultMask
+        '
+        'TextBoxOption18
+        '
+        Me.TextBoxOption18.Location = New System.Drawing.Point(704, 328)
+        Me.TextBoxOption18.Name = "TextBoxOption18"
+        Me.TextBoxOption18.ReadOnly = True
+        Me.TextBoxOption18.Size = New System.Drawing.Size(60, 20)
+        Me.TextBoxOption18.Text = AppText.DefaultOption
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.BtnStart)
+        Me.Panel1.Controls.Add(Me.BtnSettings)
+        Me.Panel1.Controls.Add(Me.ButtonRefresh)
+        Me.Panel1.Controls.Add(Me.NumericUpDown1)
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.LblBottom)
+        Me.Panel1.Controls.Add(Me.LblRight)
+        Me.Panel1.Controls.Add(Me.TxtErrors)
+        Me.Panel1.Controls.Add(Me.TextBoxRow)
+        Me.Panel1.Controls.Add(Me.TextBoxFake)
+        Me.Panel1.Controls.Add(Me.TextBoxStart)
+        Me.Panel1.Location = New System.Drawing.Point(0, 354)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(770, 170)
+        '
+        'BtnStart
+        '
+        Me.BtnStart.BackColor = System.Drawing.Color.Gainsboro
+        Me.BtnStart.Location = New System.Drawing.Point(8, 8)
+        Me.BtnStart.Name = "BtnStart"
+        Me.BtnStart.Size = New System.Drawing.Size(90, 28)
+        Me.BtnStart.Text = "Start"
+        Me.BtnStart.UseVisualStyleBackColor = False
+        '
+        'BtnSettings
+        '
+        Me.BtnSettings.Location = New System.Drawing.Point(104, 8)
+        Me.BtnSettings.Name = "BtnSettings"
+        Me.BtnSettings.Size = New System.Drawing.Size(90, 28)
+        Me.BtnSettings.Text = "Settings"
+        '
+        'ButtonRefresh
+        '
+        Me.ButtonRefresh.Location = New System.Drawing.Point(200, 8)
+        Me.ButtonRefresh.Name = "ButtonRefresh"
+        Me.ButtonRefresh.Size = New System.Drawing.Size(90, 28)
+        Me.ButtonRefresh.Text = "Refresh"
+        '
+        'NumericUpDown1
+        '
+        Me.NumericUpDown1.Location = New System.Drawing.Point(300, 12)
+        Me.NumericUpDown1.Maximum = New Decimal(New Integer() {9, 0, 0, 0})
+        Me.NumericUpDown1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown1.Name = "NumericUpDown1"
+        Me.NumericUpDown1.Size = New System.Drawing.Size(50, 20)
+        Me.NumericUpDown1.Value = New Decimal(New Integer() {9, 0, 0, 0})
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(360, 14)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(402, 20)
+        Me.Label1.Text = AppText.IgnoreOffText
+        '
+        'LblBottom
+        '
+        Me.LblBottom.Location = New System.Drawing.Point(8, 68)
+        Me.LblBottom.Name = "LblBottom"
+        Me.LblBottom.Size = New System.Drawing.Size(200, 20)
+        '
+        'LblRight
+        '
+        Me.LblRight.Location = New System.Drawing.Point(212, 68)
+        Me.LblRight.Name = "LblRight"
+        Me.LblRight.Size = New System.Drawing.Size(550, 20)
+        '
+        'TxtErrors
+        '
+        Me.TxtErrors.Location = New System.Drawing.Point(8, 92)
+        Me.TxtErrors.Multiline = True
+        Me.TxtErrors.Name = "TxtErrors"
+        Me.TxtErrors.ReadOnly = True
+        Me.TxtErrors.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TxtErrors.Size = New System.Drawing.Size(754, 70)
+        '
+        'TextBoxRow
+        '
+        Me.TextBoxRow.Location = New System.Drawing.Point(8, 92)
+        Me.TextBoxRow.Multiline = True
+        Me.TextBoxRow.Name = "TextBoxRow"
+        Me.TextBoxRow.Size = New System.Drawing.Size(10, 26)
+        Me.TextBoxRow.Visible = False
+        '
+        'TextBoxFake
+        '
+        Me.TextBoxFake.Location = New System.Drawing.Point(8, 92)
+        Me.TextBoxFake.Name = "TextBoxFake"
+        Me.TextBoxFake.Size = New System.Drawing.Size(250, 20)
+        Me.TextBoxFake.Visible = False
+        '
+        'TextBoxStart
+        '
+        Me.TextBoxStart.Location = New System.Drawing.Point(-50, 0)
+        Me.TextBoxStart.Name = "TextBoxStart"
+        Me.TextBoxStart.Size = New System.Drawing.Size(10, 20)
+        '
         'FrmMain
         '
         resources.ApplyResources(Me, "$this")
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(230, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(770, 524)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.TextBoxOption18)
+        Me.Controls.Add(Me.TextBoxMask9)
+        Me.Controls.Add(Me.Button7)
+        Me.Controls.Add(Me.TextBoxPath18)
+        Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.TextBoxPath17)
+        Me.Controls.Add(Me.pctIgore9)
+        Me.Controls.Add(Me.lblName9)
+        Me.Controls.Add(Me.TextBoxOption16)
+        Me.Controls.Add(Me.TextBoxMask8)
+        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.TextBoxPath16)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.TextBoxPath15)
+        Me.Controls.Add(Me.pctIgore8)
+        Me.Controls.Add(Me.lblName8)
+        Me.Controls.Add(Me.TextBoxOption14)
+        Me.Controls.Add(Me.TextBoxMask7)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.TextBoxPath14)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.TextBoxPath13)
+        Me.Controls.Add(Me.pctIgore7)
+        Me.Controls.Add(Me.lblName7)
+        Me.Controls.Add(Me.TextBoxOption12)
+        Me.Controls.Add(Me.TextBoxMask6)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.TextBoxPath12)
+        Me.Controls.Add(Me.TextBoxPath11)
+        Me.Controls.Add(Me.pctIgore6)
+        Me.Controls.Add(Me.lblName6)
+        Me.Controls.Add(Me.TextBoxMask5)
+        Me.Controls.Add(Me.TextBoxPath10)
+        Me.Controls.Add(Me.TextBoxPath9)
+        Me.Controls.Add(Me.pctIgore5)
+        Me.Controls.Add(Me.lblName5)
+        Me.Controls.Add(Me.TextBoxMask4)
+        Me.Controls.Add(Me.TextBoxPath8)
+        Me.Controls.Add(Me.TextBoxPath7)
+        Me.Controls.Add(Me.pctIgore4)
+        Me.Controls.Add(Me.lblName4)
+        Me.Controls.Add(Me.TextBoxMask3)
+        Me.Controls.Add(Me.TextBoxPath6)
+        Me.Controls.Add(Me.TextBoxPath5)
+        Me.Controls.Add(Me.pctIgore3)
+        Me.Controls.Add(Me.lblName3)
+        Me.Controls.Add(Me.TextBoxMask2)
+        Me.Controls.Add(Me.TextBoxPath4)
+        Me.Controls.Add(Me.TextBoxPath3)
+        Me.Controls.Add(Me.pctIgore2)
+        Me.Controls.Add(Me.lblName2)
+        Me.Controls.Add(Me.TextBoxMask1)
+        Me.Controls.Add(Me.TextBoxPath2)
+        Me.Controls.Add(Me.TextBoxPath1)
+        Me.Controls.Add(Me.pctIgore1)
+        Me.Controls.Add(Me.lblName1)
+        Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.lblHeader)
         Me.Controls.Add(Me.pnlAlternate)
         Me.Controls.Add(Me.cbLblTo)
@@ -979,9 +1659,12 @@ Partial Class FrmMain
         Me.Controls.Add(Me.cbDelNot2)
         Me.Controls.Add(Me.cbOverWrite4)
         Me.Controls.Add(Me.cbDelNot4)
+        Me.Panel1.Controls.Add(Me.pgbarFileCopy)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "FrmMain"
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
         Me.pnlAlternate.ResumeLayout(False)
         Me.pnlAlternate.PerformLayout()
         Me.mnuTop.ResumeLayout(False)
@@ -1024,8 +1707,193 @@ Partial Class FrmMain
         CType(Me.picNotFound, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tmrProgress, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.tmrCompBoxDisplay, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents fbFolderBrowserDialog As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents cmdCopy As System.Windows.Forms.Button
+    Friend WithEvents lblDate As System.Windows.Forms.Label
+    Friend WithEvents lblTimeH As System.Windows.Forms.Label
+    Friend WithEvents cmdAlternates As System.Windows.Forms.Button
+    Friend WithEvents lblNotFound As System.Windows.Forms.Label
+    Friend WithEvents lblSubDirs As System.Windows.Forms.Label
+    Friend WithEvents lblCopyDate As System.Windows.Forms.Label
+    Friend WithEvents lblProtected As System.Windows.Forms.Label
+    Friend WithEvents lblFollow As System.Windows.Forms.Label
+    Friend WithEvents lblInUse As System.Windows.Forms.Label
+    Friend WithEvents lblDelNot As System.Windows.Forms.Label
+    Friend WithEvents lblNonEmpty As System.Windows.Forms.Label
+    Friend WithEvents lblOneDrive As System.Windows.Forms.Label
+    Friend WithEvents lblExDir As System.Windows.Forms.Label
+    Friend WithEvents lblOverwrite As System.Windows.Forms.Label
+    Friend WithEvents lblRemoveComplete As System.Windows.Forms.Label
+    Friend WithEvents lblReplace As System.Windows.Forms.Label
+    Friend WithEvents lblIncLetters As System.Windows.Forms.Label
+    Friend WithEvents lblCopyNow As System.Windows.Forms.Label
+    Friend WithEvents lblDeleteFiles As System.Windows.Forms.Label
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents lblCurrentFile As System.Windows.Forms.Label
+    Friend WithEvents lblFileCount As System.Windows.Forms.Label
+    Friend WithEvents pgbarFileCopy As System.Windows.Forms.ProgressBar
+    Friend WithEvents pnlAlternate As System.Windows.Forms.Panel
+    Friend WithEvents lblLink As System.Windows.Forms.Label
+    Friend WithEvents txtLink As System.Windows.Forms.TextBox
+    Friend WithEvents cbLinks As System.Windows.Forms.ComboBox
+    Friend WithEvents lblLinked As System.Windows.Forms.Label
+    Friend WithEvents mnuTop As System.Windows.Forms.MenuStrip
+    Friend WithEvents tsmHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmWebsite As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmHelpFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblMail As System.Windows.Forms.Label
+    Friend WithEvents lblIn24Hr As System.Windows.Forms.Label
+    Friend WithEvents lblAllProb As System.Windows.Forms.Label
+    Friend WithEvents lblUseRegOver As System.Windows.Forms.Label
+    Friend WithEvents lblRegKey As System.Windows.Forms.Label
+    Friend WithEvents lblHiddenSys As System.Windows.Forms.Label
+    Friend WithEvents lblTags As System.Windows.Forms.Label
+    Friend WithEvents lblExFiles As System.Windows.Forms.Label
+    Friend WithEvents lblCheck As System.Windows.Forms.Label
+    Friend WithEvents txtBWLimitF As System.Windows.Forms.TextBox
+    Friend WithEvents lblAvailable As System.Windows.Forms.Label
+    Friend WithEvents txtDirInfo As System.Windows.Forms.TextBox
+    Friend WithEvents txtProtectFile As System.Windows.Forms.TextBox
+    Friend WithEvents txtAlternateF1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAlternateD1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAlternateF2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAlternateD2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAlternateF3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAlternateD3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtToolTips As System.Windows.Forms.ToolTip
+    Friend WithEvents btnBack As System.Windows.Forms.Button
+    Friend WithEvents picDateInfo As System.Windows.Forms.PictureBox
+    Friend WithEvents pic24hr As System.Windows.Forms.PictureBox
+    Friend WithEvents picReplace As System.Windows.Forms.PictureBox
+    Friend WithEvents picIncludeLetters As System.Windows.Forms.PictureBox
+    Friend WithEvents picFollow As System.Windows.Forms.PictureBox
+    Friend WithEvents picRemoveComplete As System.Windows.Forms.PictureBox
+    Friend WithEvents picDelete As System.Windows.Forms.PictureBox
+    Friend WithEvents picMinOverwrite As System.Windows.Forms.PictureBox
+    Friend WithEvents picMinExDir As System.Windows.Forms.PictureBox
+    Friend WithEvents picOneDive As System.Windows.Forms.PictureBox
+    Friend WithEvents picNonEmpty As System.Windows.Forms.PictureBox
+    Friend WithEvents picDeleteNot As System.Windows.Forms.PictureBox
+    Friend WithEvents picDirLevel As System.Windows.Forms.PictureBox
+    Friend WithEvents picMail As System.Windows.Forms.PictureBox
+    Friend WithEvents picAllProb As System.Windows.Forms.PictureBox
+    Friend WithEvents picUseRegOver As System.Windows.Forms.PictureBox
+    Friend WithEvents picRegKey As System.Windows.Forms.PictureBox
+    Friend WithEvents picHiddenSys As System.Windows.Forms.PictureBox
+    Friend WithEvents picTags As System.Windows.Forms.PictureBox
+    Friend WithEvents picExFiles As System.Windows.Forms.PictureBox
+    Friend WithEvents picExportFilter As System.Windows.Forms.PictureBox
+    Friend WithEvents picSubDirs As System.Windows.Forms.PictureBox
+    Friend WithEvents picCopyDate As System.Windows.Forms.PictureBox
+    Friend WithEvents picProtected As System.Windows.Forms.PictureBox
+    Friend WithEvents picInUse As System.Windows.Forms.PictureBox
+    Friend WithEvents picCheck As System.Windows.Forms.PictureBox
+    Friend WithEvents picLinked As System.Windows.Forms.PictureBox
+    Friend WithEvents picTo As System.Windows.Forms.PictureBox
+    Friend WithEvents picOlderThan As System.Windows.Forms.PictureBox
+    Friend WithEvents picSaveDir As System.Windows.Forms.PictureBox
+    Friend WithEvents picAvailable As System.Windows.Forms.PictureBox
+    Friend WithEvents picBWLimit As System.Windows.Forms.PictureBox
+    Friend WithEvents picAlternate As System.Windows.Forms.PictureBox
+    Friend WithEvents picLink As System.Windows.Forms.PictureBox
+    Friend WithEvents picTime As System.Windows.Forms.PictureBox
+    Friend WithEvents picNotFound As System.Windows.Forms.PictureBox
+    Friend WithEvents bwWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents chkSaveDir As System.Windows.Forms.CheckBox
+    Friend WithEvents dtpCopyDateFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpRemoveCompDateFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblOlderThan As System.Windows.Forms.Label
+    Friend WithEvents bwkCopy As System.ComponentModel.BackgroundWorker
+    Friend WithEvents bwkDelete As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrProgress As System.Timers.Timer
+    Friend WithEvents tmrCompBoxDisplay As System.Timers.Timer
+    Friend WithEvents lblTo As System.Windows.Forms.Label
+    Friend WithEvents cbLblTo As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDelNot5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbLblOverwrite As System.Windows.Forms.ComboBox
+    Friend WithEvents cbOverWrite4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDelNot4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbOverWrite3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDelLNot3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbOverWrite2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbDelNot2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblHeader As System.Windows.Forms.Label
+    Friend WithEvents lblName1 As System.Windows.Forms.Label
+    Friend WithEvents pctIgore1 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPath1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPath2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMask1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblName2 As System.Windows.Forms.Label
+    Friend WithEvents pctIgore2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPath3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPath4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMask2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblName3 As System.Windows.Forms.Label
+    Friend WithEvents pctIgore3 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPath5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPath6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMask3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblName4 As System.Windows.Forms.Label
+    Friend WithEvents pctIgore4 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPath7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPath8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMask4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblName5 As System.Windows.Forms.Label
+    Friend WithEvents pctIgore5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPath9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPath10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMask5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblName6 As System.Windows.Forms.Label
+    Friend WithEvents pctIgore6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPath11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPath12 As System.Windows.Forms.TextBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxMask6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOption12 As System.Windows.Forms.TextBox
+    Friend WithEvents lblName7 As System.Windows.Forms.Label
+    Friend WithEvents pctIgore7 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPath13 As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxPath14 As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxMask7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOption14 As System.Windows.Forms.TextBox
+    Friend WithEvents lblName8 As System.Windows.Forms.Label
+    Friend WithEvents pctIgore8 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPath15 As System.Windows.Forms.TextBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxPath16 As System.Windows.Forms.TextBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxMask8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOption16 As System.Windows.Forms.TextBox
+    Friend WithEvents lblName9 As System.Windows.Forms.Label
+    Friend WithEvents pctIgore9 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPath17 As System.Windows.Forms.TextBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxPath18 As System.Windows.Forms.TextBox
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents TextBoxMask9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxOption18 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents BtnStart As System.Windows.Forms.Button
+    Friend WithEvents BtnSettings As System.Windows.Forms.Button
+    Friend WithEvents ButtonRefresh As System.Windows.Forms.Button
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LblBottom As System.Windows.Forms.Label
+    Friend WithEvents LblRight As System.Windows.Forms.Label
+    Friend WithEvents TxtErrors As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxRow As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxFake As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxStart As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTipApp As System.Windows.Forms.ToolTip
+    Friend WithEvents BackWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackWorker2 As System.ComponentModel.BackgroundWorker
 End Class
