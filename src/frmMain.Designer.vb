@@ -1203,7 +1203,7 @@ Partial Class FrmMain
         '
         Me.Button1.Location = New System.Drawing.Point(612, 250)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(24, 20)
+        Me.Button1.Size = New System.Drawing.Size(24, 24)
         Me.Button1.Text = "X"
         '
         'TextBoxMask6
@@ -1249,7 +1249,7 @@ Partial Class FrmMain
         '
         Me.Button2.Location = New System.Drawing.Point(332, 276)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(24, 20)
+        Me.Button2.Size = New System.Drawing.Size(24, 24)
         Me.Button2.Text = "X"
         '
         'TextBoxPath14
@@ -1264,7 +1264,7 @@ Partial Class FrmMain
         '
         Me.Button3.Location = New System.Drawing.Point(612, 276)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(24, 20)
+        Me.Button3.Size = New System.Drawing.Size(24, 24)
         Me.Button3.Text = "X"
         '
         'TextBoxMask7
@@ -1310,7 +1310,7 @@ Partial Class FrmMain
         '
         Me.Button4.Location = New System.Drawing.Point(332, 302)
         Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(24, 20)
+        Me.Button4.Size = New System.Drawing.Size(24, 24)
         Me.Button4.Text = "X"
         '
         'TextBoxPath16
@@ -1325,7 +1325,7 @@ Partial Class FrmMain
         '
         Me.Button5.Location = New System.Drawing.Point(612, 302)
         Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(24, 20)
+        Me.Button5.Size = New System.Drawing.Size(24, 24)
         Me.Button5.Text = "X"
         '
         'TextBoxMask8
@@ -1371,7 +1371,7 @@ Partial Class FrmMain
         '
         Me.Button6.Location = New System.Drawing.Point(332, 328)
         Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(24, 20)
+        Me.Button6.Size = New System.Drawing.Size(24, 24)
         Me.Button6.Text = "X"
         '
         'TextBoxPath18
@@ -1386,7 +1386,7 @@ Partial Class FrmMain
         '
         Me.Button7.Location = New System.Drawing.Point(612, 328)
         Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(24, 20)
+        Me.Button7.Size = New System.Drawing.Size(24, 24)
         Me.Button7.Text = "X"
         '
         'TextBoxMask9
