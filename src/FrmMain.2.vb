@@ -28,7 +28,7 @@ Partial Public Class FrmMain
     ''' typed; then saves them and shows them as at Load.
     ''' </summary>
     Private Sub BtnSettings_Click(a As Object, e As EventArgs) Handles BtnSettings.Click
-        Using dialog As New Form With {.Text = Me.BtnSettings.Text, .Size = New Size(480, 600), .StartPosition = FormStartPosition.CenterParent}
+        Using dialog As New Form With {.Text = Me.BtnSettings.Text, .Size = New Size(480, 600)}
             dialog.Controls.Add(New PropertyGrid With {.Dock = DockStyle.Fill, .SelectedObject = frmset})
             dialog.ShowDialog(Me)
         End Using

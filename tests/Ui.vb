@@ -8,7 +8,7 @@ Friend Module Ui
     Private ReadOnly SettingsHome As String = UseOwnSettingsHome()
 
     Private Function UseOwnSettingsHome() As String
-        Dim home As String = IO.Path.Combine(IO.Path.GetTempPath(), "CopyFolders.Tests." & Guid.NewGuid().ToString("N"))
+        Dim home As String = NewFolder()
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", home)
         Return home
     End Function
