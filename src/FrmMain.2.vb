@@ -772,6 +772,7 @@ Partial Public Class FrmMain
     ''' Reloads the paths, then returns focus to TextBoxStart.
     ''' </summary>
     Private Sub ButtonRefresh_Click(a As Object, e As EventArgs) Handles ButtonRefresh.Click
+        My.Settings.Reload()
         RefreshPaths()
         Me.TextBoxStart.Select()
     End Sub

@@ -53,7 +53,9 @@ Public Class RowsTests
     <Fact>
     Public Sub Refresh_ShowsPathsSavedOutsideTheWindow()
         Using form As FrmMain = OpenForm()
-            Saved.Path3 = "/tmp/a"
+            Dim otherWindow As New Global.CopyFolders.My.MySettings()
+            otherWindow.Path3 = "/tmp/a"
+            otherWindow.Save()
             form.ButtonRefresh.PerformClick()
             Assert.Equal("/tmp/a", form.TextBoxPath3.Text)
             Assert.Equal(Color.White, form.TextBoxPath3.BackColor)
