@@ -16,6 +16,9 @@ Partial Public Class FrmMain
 
 #Region "Load and Settings"
     Private Sub FrmMain_Load(a As Object, e As EventArgs) Handles MyBase.Load
+        ' A count typed in the Settings grid outside the spinner's range is brought into it, so
+        ' setting the spinner's value does not throw and stop Load before the rows and paths show.
+        My.Settings.Items = CInt(Math.Max(Me.NumericUpDown1.Minimum, Math.Min(Me.NumericUpDown1.Maximum, My.Settings.Items)))
         iq = True
         Me.NumericUpDown1.Value = My.Settings.Items
         iq = False

@@ -14,6 +14,15 @@ Public Class RowsTests
             Assert.NotNull(form.tsmHelpFile.Image)
             Assert.Equal("Help", form.tsmHelp.Text)
         End Using
+        ' A count typed in the Settings grid beyond the spinner's range.
+        Using form As FrmMain = OpenForm(Sub(s)
+                                              s.Items = 10
+                                              s.Path1 = "/tmp/p"
+                                          End Sub)
+            Assert.Equal(9D, form.NumericUpDown1.Value)
+            Assert.Equal("/tmp/p", form.TextBoxPath1.Text)
+            Assert.Equal(form.TextBoxPath18.Top + Saved.TxtHeight, form.Panel1.Top)
+        End Using
     End Sub
 
     <Fact>
