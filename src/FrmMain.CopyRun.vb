@@ -5,9 +5,9 @@ Partial Public Class FrmMain
 
 #Region "++++ Private Variables ++++"
 
-    Private boo_InWork As Boolean
+    Private boo_StopRequested As Boolean
     ''' <summary>
-    ''' Set with boo_InWork when the window is closed during a run. CallTheFinal then closes it.
+    ''' Set with boo_StopRequested when the window is closed during a run. CallTheFinal then closes it.
     ''' </summary>
     Private boo_StopCopyFolders As Boolean
     ''' <summary>
@@ -71,7 +71,7 @@ Partial Public Class FrmMain
             '                                        Execute it 1-st time
             '/////////////////////////////////////////////////////////////////////////////////////////////////////
 
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             ' A pair runs only when its pctIgoreN label has a colour other than the form's. Pairs are
             ' tested one by one, so gaps are allowed and pair 3 can run without pair 2.
@@ -92,7 +92,7 @@ Partial Public Class FrmMain
             ' This check repeats between pairs, so a stop takes effect only after the current pair
             ' is finished. A stopped run skips the maximum, the second pass and the copying
             ' entirely.
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
 
             If Not pctIgore2.BackColor = Me.BackColor Then
@@ -105,7 +105,7 @@ Partial Public Class FrmMain
                     ListOfFolder2 = New List(Of String)(GetProgressAll())
                 End If
             End If
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             If Not pctIgore3.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path5) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path6) Then
@@ -117,7 +117,7 @@ Partial Public Class FrmMain
                     ListOfFolder3 = New List(Of String)(GetProgressAll())
                 End If
             End If
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             If Not pctIgore4.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path7) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path8) Then
@@ -129,7 +129,7 @@ Partial Public Class FrmMain
                     ListOfFolder4 = New List(Of String)(GetProgressAll())
                 End If
             End If
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             If Not pctIgore5.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path9) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path10) Then
@@ -141,7 +141,7 @@ Partial Public Class FrmMain
                     ListOfFolder5 = New List(Of String)(GetProgressAll())
                 End If
             End If
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             If Not pctIgore6.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path11) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path12) Then
@@ -153,7 +153,7 @@ Partial Public Class FrmMain
                     ListOfFolder6 = New List(Of String)(GetProgressAll())
                 End If
             End If
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             If Not pctIgore7.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path13) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path14) Then
@@ -165,7 +165,7 @@ Partial Public Class FrmMain
                     ListOfFolder7 = New List(Of String)(GetProgressAll())
                 End If
             End If
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             If Not pctIgore8.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path15) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path16) Then
@@ -177,7 +177,7 @@ Partial Public Class FrmMain
                     ListOfFolder8 = New List(Of String)(GetProgressAll())
                 End If
             End If
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             If Not pctIgore9.BackColor = Me.BackColor Then
                 If My.Computer.FileSystem.DirectoryExists(frmset.Path17) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path18) Then
@@ -210,7 +210,7 @@ Partial Public Class FrmMain
             ' filled under the same tests, and a different test would copy a pair with a list it
             ' was not counted for. A folder that vanished between the passes makes that pair skip
             ' silently.
-            If boo_InWork = False Then
+            If boo_StopRequested = False Then
                 If Not pctIgore1.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path1) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path2) Then
                         booStopWork = True
@@ -225,7 +225,7 @@ Partial Public Class FrmMain
                         WorkFunction(ListOfFolder1)
                     End If
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If Not pctIgore2.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path3) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path4) Then
@@ -238,7 +238,7 @@ Partial Public Class FrmMain
                         WorkFunction(ListOfFolder2)
                     End If
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If Not pctIgore3.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path5) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path6) Then
@@ -251,7 +251,7 @@ Partial Public Class FrmMain
                         WorkFunction(ListOfFolder3)
                     End If
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If Not pctIgore4.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path7) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path8) Then
@@ -264,7 +264,7 @@ Partial Public Class FrmMain
                         WorkFunction(ListOfFolder4)
                     End If
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If Not pctIgore5.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path9) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path10) Then
@@ -277,7 +277,7 @@ Partial Public Class FrmMain
                         WorkFunction(ListOfFolder5)
                     End If
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If Not pctIgore6.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path11) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path12) Then
@@ -290,7 +290,7 @@ Partial Public Class FrmMain
                         WorkFunction(ListOfFolder6)
                     End If
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If Not pctIgore7.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path13) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path14) Then
@@ -303,7 +303,7 @@ Partial Public Class FrmMain
                         WorkFunction(ListOfFolder7)
                     End If
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If Not pctIgore8.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path15) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path16) Then
@@ -316,7 +316,7 @@ Partial Public Class FrmMain
                         WorkFunction(ListOfFolder8)
                     End If
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If Not pctIgore9.BackColor = Me.BackColor Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path17) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path18) Then
@@ -379,7 +379,7 @@ Partial Public Class FrmMain
         ''/////////////////////////////////////////////
         ''/// DISPLAY ANY KILLED and BROKEN PROCESS ///
         ''/////////////////////////////////////////////
-        If boo_InWork = True Then
+        If boo_StopRequested = True Then
             ''
             LblRight.Text = Language.LB8_sTextStoped &
                             Language.LB9_sTextCopied & intFilesCopied.ToString &
@@ -406,11 +406,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub BtnStart_Click(a As Object, e As EventArgs) Handles BtnStart.Click
         If BackWorker1.IsBusy OrElse BackWorker2.IsBusy Then
-            boo_InWork = True
+            boo_StopRequested = True
             BtnStart.Enabled = False
             Exit Sub
         End If
-        boo_InWork = False
+        boo_StopRequested = False
         BtnSettings.Enabled = False
         BtnStart.BackColor = Color.Tomato
         SetMarqueeStyle(True)
@@ -427,7 +427,7 @@ Partial Public Class FrmMain
     Private Sub FrmMain_FormClosing(a As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If BackWorker1.IsBusy OrElse BackWorker2.IsBusy Then
             boo_StopCopyFolders = True
-            boo_InWork = True
+            boo_StopRequested = True
             BtnStart.Enabled = False
             e.Cancel = True
         End If
@@ -547,7 +547,7 @@ Partial Public Class FrmMain
             '/////////////////////////////////////////////////////////////////////////////////////////////////////
             '                                        Execute it 1-st time
             '/////////////////////////////////////////////////////////////////////////////////////////////////////
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             ' Pair 1 is not tied to frmset.Items. An Items of 0 or 1 still runs pair 1 whenever
             ' both of its folders exist.
@@ -559,7 +559,7 @@ Partial Public Class FrmMain
                 strMode = res.sModeMirror
                 ListOfFolder1 = New List(Of String)(GetProgressAll())
             End If
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             ' The tests are nested, so pair k is reached only when Items >= k and no earlier stop
             ' check has fired. For example, Items = 4 uses pairs 1 to 4 (Path1 to Path8) and never
@@ -574,7 +574,7 @@ Partial Public Class FrmMain
                     strMode = res.sModeMirror
                     ListOfFolder2 = New List(Of String)(GetProgressAll())
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If frmset.Items >= 3 Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path5) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path6) Then
@@ -585,7 +585,7 @@ Partial Public Class FrmMain
                         strMode = res.sModeMirror
                         ListOfFolder3 = New List(Of String)(GetProgressAll())
                     End If
-                    If boo_InWork = True Then Exit Sub
+                    If boo_StopRequested = True Then Exit Sub
 
                     If frmset.Items >= 4 Then
                         If My.Computer.FileSystem.DirectoryExists(frmset.Path7) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path8) Then
@@ -596,7 +596,7 @@ Partial Public Class FrmMain
                             strMode = res.sModeMirror
                             ListOfFolder4 = New List(Of String)(GetProgressAll())
                         End If
-                        If boo_InWork = True Then Exit Sub
+                        If boo_StopRequested = True Then Exit Sub
 
                         If frmset.Items >= 5 Then
                             If My.Computer.FileSystem.DirectoryExists(frmset.Path9) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path10) Then
@@ -607,7 +607,7 @@ Partial Public Class FrmMain
                                 strMode = res.sModeMirror
                                 ListOfFolder5 = New List(Of String)(GetProgressAll())
                             End If
-                            If boo_InWork = True Then Exit Sub
+                            If boo_StopRequested = True Then Exit Sub
 
                             If frmset.Items >= 6 Then
                                 If My.Computer.FileSystem.DirectoryExists(frmset.Path11) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path12) Then
@@ -618,7 +618,7 @@ Partial Public Class FrmMain
                                     strMode = res.sModeMirror
                                     ListOfFolder6 = New List(Of String)(GetProgressAll())
                                 End If
-                                If boo_InWork = True Then Exit Sub
+                                If boo_StopRequested = True Then Exit Sub
 
                                 If frmset.Items >= 7 Then
                                     If My.Computer.FileSystem.DirectoryExists(frmset.Path13) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path14) Then
@@ -629,7 +629,7 @@ Partial Public Class FrmMain
                                         strMode = res.sModeMirror
                                         ListOfFolder7 = New List(Of String)(GetProgressAll())
                                     End If
-                                    If boo_InWork = True Then Exit Sub
+                                    If boo_StopRequested = True Then Exit Sub
 
                                     If frmset.Items >= 8 Then
                                         If My.Computer.FileSystem.DirectoryExists(frmset.Path15) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path16) Then
@@ -640,7 +640,7 @@ Partial Public Class FrmMain
                                             strMode = res.sModeMirror
                                             ListOfFolder8 = New List(Of String)(GetProgressAll())
                                         End If
-                                        If boo_InWork = True Then Exit Sub
+                                        If boo_StopRequested = True Then Exit Sub
 
                                         If frmset.Items >= 9 Then
                                             If My.Computer.FileSystem.DirectoryExists(frmset.Path17) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path18) Then
@@ -675,7 +675,7 @@ Partial Public Class FrmMain
 
             ' A stop during counting ends the run before any copying starts. CallTheFinal then
             ' reports it as stopped.
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             ' The copy pass repeats the first pass's nesting exactly, so each ListOfFolderN
             ' reaches the pair it was counted for. A pair whose folder appeared only after
@@ -689,7 +689,7 @@ Partial Public Class FrmMain
                 intBK = frmset.BK1
                 WorkFunction(ListOfFolder1)
             End If
-            If boo_InWork = True Then Exit Sub
+            If boo_StopRequested = True Then Exit Sub
 
             ' The same Items threshold as in the first pass. Changing one threshold without the
             ' other would copy a pair with an empty list, or count a pair that is never copied.
@@ -703,7 +703,7 @@ Partial Public Class FrmMain
                     intBK = frmset.BK2
                     WorkFunction(ListOfFolder2)
                 End If
-                If boo_InWork = True Then Exit Sub
+                If boo_StopRequested = True Then Exit Sub
 
                 If frmset.Items >= 3 Then
                     If My.Computer.FileSystem.DirectoryExists(frmset.Path5) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path6) Then
@@ -715,7 +715,7 @@ Partial Public Class FrmMain
                         intBK = frmset.BK3
                         WorkFunction(ListOfFolder3)
                     End If
-                    If boo_InWork = True Then Exit Sub
+                    If boo_StopRequested = True Then Exit Sub
 
                     If frmset.Items >= 4 Then
                         If My.Computer.FileSystem.DirectoryExists(frmset.Path7) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path8) Then
@@ -727,7 +727,7 @@ Partial Public Class FrmMain
                             intBK = frmset.BK4
                             WorkFunction(ListOfFolder4)
                         End If
-                        If boo_InWork = True Then Exit Sub
+                        If boo_StopRequested = True Then Exit Sub
 
                         If frmset.Items >= 5 Then
                             If My.Computer.FileSystem.DirectoryExists(frmset.Path9) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path10) Then
@@ -739,7 +739,7 @@ Partial Public Class FrmMain
                                 intBK = frmset.BK5
                                 WorkFunction(ListOfFolder5)
                             End If
-                            If boo_InWork = True Then Exit Sub
+                            If boo_StopRequested = True Then Exit Sub
 
                             If frmset.Items >= 6 Then
                                 If My.Computer.FileSystem.DirectoryExists(frmset.Path11) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path12) Then
@@ -751,7 +751,7 @@ Partial Public Class FrmMain
                                     intBK = frmset.BK6
                                     WorkFunction(ListOfFolder6)
                                 End If
-                                If boo_InWork = True Then Exit Sub
+                                If boo_StopRequested = True Then Exit Sub
 
                                 If frmset.Items >= 7 Then
                                     If My.Computer.FileSystem.DirectoryExists(frmset.Path13) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path14) Then
@@ -763,7 +763,7 @@ Partial Public Class FrmMain
                                         intBK = frmset.BK7
                                         WorkFunction(ListOfFolder7)
                                     End If
-                                    If boo_InWork = True Then Exit Sub
+                                    If boo_StopRequested = True Then Exit Sub
 
                                     If frmset.Items >= 8 Then
                                         If My.Computer.FileSystem.DirectoryExists(frmset.Path15) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path16) Then
@@ -775,7 +775,7 @@ Partial Public Class FrmMain
                                             intBK = frmset.BK8
                                             WorkFunction(ListOfFolder8)
                                         End If
-                                        If boo_InWork = True Then Exit Sub
+                                        If boo_StopRequested = True Then Exit Sub
 
                                         If frmset.Items >= 9 Then
                                             If My.Computer.FileSystem.DirectoryExists(frmset.Path17) AndAlso My.Computer.FileSystem.DirectoryExists(frmset.Path18) Then
