@@ -6,7 +6,7 @@ Partial Public Class FrmMain
     ''' without saving settings or rearranging rows. It starts True, so the designer's setting of the
     ''' value stores nothing; Load turns it off.
     ''' </summary>
-    Private iq As Boolean = True
+    Private ignoreCountChange As Boolean = True
 
 #Region "Main Method - FrmMain"
 
@@ -19,9 +19,9 @@ Partial Public Class FrmMain
         ' A count typed in the Settings grid outside the spinner's range is brought into it, so
         ' setting the spinner's value does not throw and stop Load before the rows and paths show.
         My.Settings.Items = CInt(Math.Max(Me.NumericUpDown1.Minimum, Math.Min(Me.NumericUpDown1.Maximum, My.Settings.Items)))
-        iq = True
+        ignoreCountChange = True
         Me.NumericUpDown1.Value = My.Settings.Items
-        iq = False
+        ignoreCountChange = False
         ArrangePathRows()
         RefreshPaths()
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class FrmMain
 
 #Region "Numeric Up & Down"
     Private Sub NumericUpDown1_ValueChanged(ByVal a As Object, ByVal e As EventArgs) Handles NumericUpDown1.ValueChanged
-        If iq Then Exit Sub
+        If ignoreCountChange Then Exit Sub
         ' Stores the control's Value as the number of visible rows.
         My.Settings.Items = CInt(Me.NumericUpDown1.Value)
         ' Both heights are stored before ArrangePathRows runs, so they come from the layout in
@@ -261,7 +261,7 @@ Partial Public Class FrmMain
     ''' otherwise to AppText.IgnoreOffText.
     ''' </summary>
     Private Sub UpdateIgnoreLabel()
-        Dim IsIssetIgnore As Boolean = False
+        Dim isAnyMarked As Boolean = False
         ' Only direct children of the form are scanned. A pctIgore label placed inside a panel or
         ' other container is not seen.
         For Each ctrl As Control In Me.Controls
@@ -269,13 +269,13 @@ Partial Public Class FrmMain
             ' Renaming a label or changing its type drops it from the check.
             If TypeOf ctrl Is Label AndAlso ctrl.Name.StartsWith("pctIgore", StringComparison.Ordinal) Then
                 If ctrl.BackColor = Color.Tomato Then
-                    IsIssetIgnore = True
+                    isAnyMarked = True
                     ' One match decides the result, so the scan stops there.
                     Exit For
                 End If
             End If
         Next
-        If IsIssetIgnore Then
+        If isAnyMarked Then
             Me.Label1.Text = AppText.IgnoreOnText
         Else
             Me.Label1.Text = AppText.IgnoreOffText

@@ -119,7 +119,7 @@ Public Class RowsTests
                                               s.Items = 5
                                               s.TxtHeight = 30
                                           End Sub)
-            ' Load set the spinner while iq was on: nothing was stored.
+            ' Load set the spinner while ignoreCountChange was on: nothing was stored.
             Assert.Equal(5D, form.NumericUpDown1.Value)
             Assert.Equal(30, Saved.TxtHeight)
             form.NumericUpDown1.Value = 4
