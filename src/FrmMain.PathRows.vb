@@ -477,19 +477,19 @@ Partial Public Class FrmMain
         ' The path is shortened only when its rendered width reaches the box width minus one
         ' pixel. A path that already fits stays whole, and no tooltip is set here.
         If (TextRenderer.MeasureText(Me.TextBoxPath1.Text, Me.TextBoxPath1.Font).Width >= Me.TextBoxPath1.Width - 1) Then
-            ' a1 drops by one before its first use, so the first trial keeps Length - 4
+            ' keepLength drops by one before its first use, so the first trial keeps Length - 4
             ' characters. For a 40-character path, the first trial is the ellipsis plus the last
             ' 36 characters.
-            Dim a1 As Integer = Me.TextBoxPath1.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath1.Text.Length - AppText.Ellipsis.Length
             ' TextBoxFake is the measuring box. The fit is checked against its width and font, not
             ' this box's, so the result only fits here when both boxes share width and font.
             Me.TextBoxFake.Text = Me.TextBoxPath1.Text
             Do
-                a1 -= 1
+                keepLength -= 1
                 ' Right() cuts the previous trial, ellipsis included, so each pass drops one more
                 ' character from the left and keeps the end of the path. For 40 characters: the
                 ' ellipsis plus the last 36, then the ellipsis plus the last 35, and so on.
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath1.Text = Me.TextBoxFake.Text
             ' The box now holds the shortened text, so the tooltip takes the full path from
@@ -503,11 +503,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath2_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath2.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath2.Text, Me.TextBoxPath2.Font).Width >= Me.TextBoxPath2.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath2.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath2.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath2.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath2.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath2, My.Settings.Path2)
@@ -519,11 +519,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath3_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath3.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath3.Text, Me.TextBoxPath3.Font).Width >= Me.TextBoxPath3.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath3.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath3.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath3.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath3.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath3, My.Settings.Path3)
@@ -535,11 +535,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath4_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath4.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath4.Text, Me.TextBoxPath4.Font).Width >= Me.TextBoxPath4.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath4.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath4.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath4.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath4.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath4, My.Settings.Path4)
@@ -551,11 +551,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath5_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath5.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath5.Text, Me.TextBoxPath5.Font).Width >= Me.TextBoxPath5.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath5.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath5.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath5.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath5.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath5, My.Settings.Path5)
@@ -567,11 +567,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath6_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath6.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath6.Text, Me.TextBoxPath6.Font).Width >= Me.TextBoxPath6.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath6.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath6.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath6.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath6.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath6, My.Settings.Path6)
@@ -583,11 +583,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath7_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath7.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath7.Text, Me.TextBoxPath7.Font).Width >= Me.TextBoxPath7.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath7.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath7.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath7.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath7.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath7, My.Settings.Path7)
@@ -599,11 +599,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath8_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath8.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath8.Text, Me.TextBoxPath8.Font).Width >= Me.TextBoxPath8.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath8.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath8.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath8.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath8.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath8, My.Settings.Path8)
@@ -615,11 +615,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath9_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath9.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath9.Text, Me.TextBoxPath9.Font).Width >= Me.TextBoxPath9.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath9.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath9.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath9.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath9.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath9, My.Settings.Path9)
@@ -631,11 +631,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath10_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath10.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath10.Text, Me.TextBoxPath10.Font).Width >= Me.TextBoxPath10.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath10.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath10.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath10.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath10.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath10, My.Settings.Path10)
@@ -647,11 +647,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath11_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath11.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath11.Text, Me.TextBoxPath11.Font).Width >= Me.TextBoxPath11.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath11.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath11.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath11.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath11.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath11, My.Settings.Path11)
@@ -663,11 +663,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath12_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath12.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath12.Text, Me.TextBoxPath12.Font).Width >= Me.TextBoxPath12.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath12.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath12.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath12.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath12.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath12, My.Settings.Path12)
@@ -679,11 +679,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath13_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath13.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath13.Text, Me.TextBoxPath13.Font).Width >= Me.TextBoxPath13.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath13.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath13.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath13.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath13.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath13, My.Settings.Path13)
@@ -695,11 +695,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath14_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath14.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath14.Text, Me.TextBoxPath14.Font).Width >= Me.TextBoxPath14.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath14.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath14.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath14.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath14.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath14, My.Settings.Path14)
@@ -711,11 +711,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath15_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath15.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath15.Text, Me.TextBoxPath15.Font).Width >= Me.TextBoxPath15.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath15.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath15.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath15.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath15.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath15, My.Settings.Path15)
@@ -727,11 +727,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath16_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath16.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath16.Text, Me.TextBoxPath16.Font).Width >= Me.TextBoxPath16.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath16.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath16.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath16.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath16.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath16, My.Settings.Path16)
@@ -743,11 +743,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath17_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath17.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath17.Text, Me.TextBoxPath17.Font).Width >= Me.TextBoxPath17.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath17.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath17.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath17.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath17.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath17, My.Settings.Path17)
@@ -759,11 +759,11 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Sub TextBoxPath18_pathlength_ToolTip(a As Object, e As EventArgs) Handles TextBoxPath18.TextChanged
         If (TextRenderer.MeasureText(Me.TextBoxPath18.Text, Me.TextBoxPath18.Font).Width >= Me.TextBoxPath18.Width - 1) Then
-            Dim a1 As Integer = Me.TextBoxPath18.Text.Length - 3
+            Dim keepLength As Integer = Me.TextBoxPath18.Text.Length - AppText.Ellipsis.Length
             Me.TextBoxFake.Text = Me.TextBoxPath18.Text
             Do
-                a1 -= 1
-                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, a1)
+                keepLength -= 1
+                Me.TextBoxFake.Text = AppText.Ellipsis & Microsoft.VisualBasic.Right(Me.TextBoxFake.Text, keepLength)
             Loop While TextRenderer.MeasureText(Me.TextBoxFake.Text, Me.TextBoxFake.Font).Width >= Me.TextBoxFake.Width - 1
             Me.TextBoxPath18.Text = Me.TextBoxFake.Text
             ToolTipApp.SetToolTip(Me.TextBoxPath18, My.Settings.Path18)
